@@ -1,0 +1,169 @@
+Option Compare Text
+Imports System
+Imports System.Drawing
+Imports System.Threading
+Imports System.Net
+Imports System.IO
+Imports System.Runtime.InteropServices
+
+Public Class star
+    Dim appath As String = Application.StartupPath
+    Dim snpath As String = appath & "\设鬼初始化\sn.ini"
+    Dim setinipath As String = appath & "\设鬼初始化\shegui.ini"
+    Private Declare Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" _
+    (ByVal lpAppName As String, _
+    ByVal lpKeyName As String, _
+    ByVal lpDefault As String, _
+    ByVal lpReturnedString As String, _
+    ByVal nSize As Integer, _
+    ByVal lpFileName As String) As Integer
+    Private Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" _
+ (ByVal lpAppName As String, _
+ ByVal lpKeyName As String, _
+ ByVal lpString As String, _
+ ByVal lpFileName As String) As Integer
+
+    Public Function GetINI(ByVal Section As String, ByVal AppName As String, ByVal lpDefault As String, _
+   ByVal FileName As String) As String
+        Dim sSave As String
+        sSave = Space(256)
+        Call GetPrivateProfileString(Section, AppName, lpDefault, sSave, Len(sSave), FileName)
+        GetINI = Strings.Left(sSave, InStr(sSave, Chr(0)) - 1)
+    End Function
+    Public Function WriteINI(ByVal Section As String, ByVal AppName As String, ByVal lpDefault As String, _
+   ByVal FileName As String) As Long
+        WriteINI = WritePrivateProfileString(Section, AppName, lpDefault, FileName)
+    End Function
+
+    Dim x As New WebClient
+    Dim chekfontgo As New Thread(AddressOf chekfont)
+    Private Sub chekfont()
+        Dim xx As New WebClient
+        Dim inipath, sgfontini, ini1fontini As String
+        Dim TTfont As String
+        inipath = appath & "\设鬼初始化\sn.ini"
+        sgfontini = GetINI("sn", "fontno", "", inipath)
+        ini1fontini = GetINI("shegui", "fontno", "", setinipath)
+        If My.Computer.FileSystem.FileExists(appath & "\设鬼初始化\sgFont.ttf") = True Then
+            If sgfontini <> ini1fontini Then
+                TTfont = "http://files.example/sgsearch/sgFont.ttf"
+                xx.DownloadFile(TTfont, appath & "\设鬼初始化\sgFont.ttf")
+                WriteINI("shegui", "fontno", sgfontini, setinipath)
+            End If
+        End If
+    End Sub
+
+    Private Sub DownLoadFiles()
+        On Error Resume Next
+
+        Dim sgfontini, ini1fontini As String
+        Dim TTfont As String
+        If My.Computer.FileSystem.DirectoryExists(appath & "\设鬼搜索初始化\") = True Then
+            Rename(appath & "\设鬼搜索初始化\", appath & "\设鬼初始化\")
+            MsgBox("设鬼搜索升级后，需对原初始化文件夹进行更名，对用户数据不会造成影响。")
+            If My.Computer.FileSystem.FileExists(appath & "\设鬼初始化\shegui.ini") = True Then
+            Else
+                x.DownloadFile("http://files.example/sgsearch/shegui.ini", appath & "\设鬼初始化\shegui.ini")
+            End If
+        Else
+            If My.Computer.FileSystem.DirectoryExists(appath & "\设鬼初始化\") = True Then
+            Else
+                IO.Directory.CreateDirectory(appath & "\设鬼初始化\")
+                MsgBox("首次使用设鬼搜索，需完成初始化配置，" & vbCrLf & "将在当前位置生成 ""设鬼初始化"" 文件夹")
+                x.DownloadFile("http://files.example/sgsearch/shegui.ini", appath & "\设鬼初始化\shegui.ini")
+            End If
+        End If
+
+        Dim a = "http://files.example/sgsearch/searchSN.ini"
+        x.DownloadFile(a, appath & "\设鬼初始化\sn.ini")
+        If My.Computer.FileSystem.FileExists(appath & "\设鬼初始化\sn.ini") = True Then
+            sgfontini = GetINI("sn", "fontno", "", snpath)
+            ini1fontini = GetINI("shegui", "fontno", "", setinipath)
+            If My.Computer.FileSystem.FileExists(appath & "\设鬼初始化\sgFont.ttf") = True Then
+                chekfontgo.Start()
+            Else
+                If My.Computer.FileSystem.DirectoryExists(appath & "\设鬼初始化\") = True Then
+                Else
+                    IO.Directory.CreateDirectory(appath & "\设鬼初始化\")
+                End If
+                TTfont = "http://files.example/sgsearch/sgFont.ttf"
+                x.DownloadFile(TTfont, appath & "\设鬼初始化\sgFont.ttf")
+                WriteINI("shegui", "fontno", sgfontini, setinipath)
+            End If
+        End If
+        If My.Computer.FileSystem.FileExists(appath & "\设鬼初始化\设鬼升级组件.exe") = True Then
+            Dim snupdateini, shegui1ini As String
+            snupdateini = GetINI("sn", "updateNo", "", snpath)
+            shegui1ini = GetINI("shegui", "updateNo", "", setinipath)
+            If snupdateini <> shegui1ini Then
+                Dim sheguiup = "http://files.example/sgsearch/设鬼升级组件.exe"
+                x.DownloadFile(sheguiup, appath & "\设鬼初始化\设鬼升级组件.exe")
+                WriteINI("shegui", "updateNo", snupdateini, setinipath)
+            End If
+        Else
+            Dim sheguiup = "http://files.example/sgsearch/设鬼升级组件.exe"
+            x.DownloadFile(sheguiup, appath & "\设鬼初始化\设鬼升级组件.exe")
+        End If
+        myWebClient.DownloadFileAsync(New Uri("http://files.example/sgsearch/bg.jpg"), appath & "\设鬼初始化\bg.jpg")
+    End Sub
+
+    Private Sub star_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        chekfontgo.Abort()
+        If My.Computer.FileSystem.FileExists(appath & "\设鬼初始化\FontViewOK.exe") = True Then
+            Try
+                File.Delete(appath & "\设鬼初始化\FontViewOK.exe")
+            Catch ex As Exception
+
+            End Try
+        End If
+        If My.Computer.FileSystem.FileExists(appath & "\设鬼初始化\sheguifont.ttf") = True Then
+            Try
+                File.Delete(appath & "\设鬼初始化\sheguifont.ttf")
+            Catch ex As Exception
+
+            End Try
+        End If
+        If My.Computer.FileSystem.FileExists("设鬼搜索.exe") = True Then
+            Try
+                File.Delete("设鬼搜索.exe")
+            Catch ex As Exception
+
+            End Try
+        End If
+    End Sub
+
+    Private myWebClient As WebClient
+
+    Private Sub star_Load(sender As Object, e As EventArgs) Handles Me.Load
+        myWebClient = New WebClient()
+        AddHandler myWebClient.DownloadProgressChanged, New DownloadProgressChangedEventHandler(AddressOf ShowDownProgress)
+        DownLoadFiles()
+    End Sub
+
+    Private Sub ShowDownProgress(sender As Object, e As DownloadProgressChangedEventArgs)
+        On Error Resume Next
+        ProgressBar1.Step = 15
+        ProgressBar1.Minimum = 0
+        ProgressBar1.Maximum = 100
+        ProgressBar1.PerformStep()
+
+        If ProgressBar1.Value >= 100 Then
+            ProgressBar1.Value = 100
+        End If
+        Invoke(New Action(Of Integer)(Sub(i) Me.ProgressBar1.Value = i), e.ProgressPercentage)
+        If e.ProgressPercentage = 100 Then
+            ProgressBar1.Value = 100
+            Form1.Show()
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub star_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
+        Dim myPen As New Pen(Brushes.Goldenrod, 1)
+        e.Graphics.DrawLine(myPen, 0, 0, Width, 0)
+        e.Graphics.DrawLine(myPen, 0, 0, 0, Height)
+        e.Graphics.DrawLine(myPen, Width - 1, 0, Width - 1, Height)
+        e.Graphics.DrawLine(myPen, 0, Height - 1, Width - 1, Height - 1)
+        myPen.Dispose()
+    End Sub
+End Class
