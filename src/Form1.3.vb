@@ -235,7 +235,7 @@ Partial Public Class Form1
         网站图标提取.Show()
     End Sub
 
-    Private Sub H5在线出图快手_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles H5在线出图快手.Click
+    Private Sub H5在线出图快手_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles H5在线出图快手.Click, 串串出图快手ToolStripMenuItem.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("http://www.kabob.cc/")
     End Sub

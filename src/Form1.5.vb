@@ -112,33 +112,34 @@ Partial Public Class Form1
             End If
             Dim wclient As WebClient = New WebClient()
             wclient.Credentials = New NetworkCredential("YOUR_FTP_USER", "YOUR_FTP_PASSWORD")
-            wclient.UploadFile("ftp://203.0.113.10/htdocs/dateUs/" + tmpvar + ".txt", Application.StartupPath + "\设鬼初始化\fav.txt")
+            Dim ftpserver As String = GetINI("shegui", "ftpserver", "203.0.113.10", setinipath)
+            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/dateUs/" + tmpvar + ".txt", Application.StartupPath + "\设鬼初始化\fav.txt")
             Try
-                wclient.UploadFile("ftp://203.0.113.10/htdocs/sgNotesBac/" + tmpvar + "Mon.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Mon.xaml")
+                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Mon.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Mon.xaml")
             Catch ex As Exception
             End Try
             Try
-                wclient.UploadFile("ftp://203.0.113.10/htdocs/sgNotesBac/" + tmpvar + "Tues.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Tues.xaml")
+                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Tues.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Tues.xaml")
             Catch ex As Exception
             End Try
             Try
-                wclient.UploadFile("ftp://203.0.113.10/htdocs/sgNotesBac/" + tmpvar + "Wedn.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Wedn.xaml")
+                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Wedn.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Wedn.xaml")
             Catch ex As Exception
             End Try
             Try
-                wclient.UploadFile("ftp://203.0.113.10/htdocs/sgNotesBac/" + tmpvar + "Thur.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Thur.xaml")
+                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Thur.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Thur.xaml")
             Catch ex As Exception
             End Try
             Try
-                wclient.UploadFile("ftp://203.0.113.10/htdocs/sgNotesBac/" + tmpvar + "Fri.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Fri.xaml")
+                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Fri.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Fri.xaml")
             Catch ex As Exception
             End Try
             Try
-                wclient.UploadFile("ftp://203.0.113.10/htdocs/sgNotesBac/" + tmpvar + "Sat.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Sat.xaml")
+                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Sat.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Sat.xaml")
             Catch ex As Exception
             End Try
             Try
-                wclient.UploadFile("ftp://203.0.113.10/htdocs/sgNotesBac/" + tmpvar + "Sun.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Sun.xaml")
+                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Sun.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Sun.xaml")
             Catch ex As Exception
             End Try
             wclient.Dispose()
@@ -227,32 +228,33 @@ Partial Public Class Form1
         End If
         Dim wclient As WebClient = New WebClient()
         wclient.Credentials = New NetworkCredential("YOUR_FTP_USER", "YOUR_FTP_PASSWORD")
+        Dim ftpserver As String = GetINI("shegui", "ftpserver", "203.0.113.10", setinipath)
         Try
-            wclient.UploadFile("ftp://203.0.113.10/htdocs/sgNotesBac/" + tmpvar + "Mon.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Mon.xaml")
+            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Mon.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Mon.xaml")
         Catch ex As Exception
         End Try
         Try
-            wclient.UploadFile("ftp://203.0.113.10/htdocs/sgNotesBac/" + tmpvar + "Tues.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Tues.xaml")
+            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Tues.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Tues.xaml")
         Catch ex As Exception
         End Try
         Try
-            wclient.UploadFile("ftp://203.0.113.10/htdocs/sgNotesBac/" + tmpvar + "Wedn.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Wedn.xaml")
+            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Wedn.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Wedn.xaml")
         Catch ex As Exception
         End Try
         Try
-            wclient.UploadFile("ftp://203.0.113.10/htdocs/sgNotesBac/" + tmpvar + "Thur.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Thur.xaml")
+            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Thur.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Thur.xaml")
         Catch ex As Exception
         End Try
         Try
-            wclient.UploadFile("ftp://203.0.113.10/htdocs/sgNotesBac/" + tmpvar + "Fri.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Fri.xaml")
+            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Fri.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Fri.xaml")
         Catch ex As Exception
         End Try
         Try
-            wclient.UploadFile("ftp://203.0.113.10/htdocs/sgNotesBac/" + tmpvar + "Sat.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Sat.xaml")
+            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Sat.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Sat.xaml")
         Catch ex As Exception
         End Try
         Try
-            wclient.UploadFile("ftp://203.0.113.10/htdocs/sgNotesBac/" + tmpvar + "Sun.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Sun.xaml")
+            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Sun.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Sun.xaml")
         Catch ex As Exception
         End Try
         wclient.Dispose()
@@ -324,5 +326,207 @@ Partial Public Class Form1
             Process.Start("https://v3.polarr.co/")
         Catch ex As Exception
         End Try
+    End Sub
+
+    Dim c As Integer
+    Dim sosuoLei As String = "网页"
+    Dim sgFonts As New System.Drawing.Text.PrivateFontCollection
+
+    ''' <summary>
+    ''' Puts the icon font on the toolbar's glyph buttons; each button keeps its size.
+    ''' </summary>
+    Private Sub GetFontFamilyName(ByVal family As FontFamily)
+        ' Mono's libgdiplus cannot measure a font of a private collection once installed fonts are
+        ' in use; there the family's name finds the same face among the installed fonts.
+        Dim byName As Boolean = False
+        Try
+            Dim height As Integer = New Font(family, 9).Height
+        Catch ex As ArgumentException
+            byName = True
+        End Try
+        For Each glyph As Button In New Button() {提取网站图标, 高清截屏, 屏幕取色, 屏幕涂鸦, 百度脑图, 便签, 色彩搭配, 站长工具, H5在线出图快手, ICO图标生成, 拼脸画, 在线美图秀秀, 在线抠图神器, 在线绘图, 简繁体转换, OCR图片转文字, 字体识别, 书法字生成, 在线浏览字体}
+            Dim size As Size = glyph.Size
+            If byName Then
+                glyph.Font = New Font(family.Name, glyph.Font.Size)
+            Else
+                glyph.Font = New Font(family, glyph.Font.Size)
+            End If
+            glyph.Size = size
+        Next
+    End Sub
+
+    Private Sub firstopen()
+        Dim ttf As String = Path.Combine(appath, "设鬼初始化", "sgFont.ttf")
+        If My.Computer.FileSystem.FileExists(ttf) Then
+            sgFonts.AddFontFile(ttf)
+            Invoke(gInstance, sgFonts.Families(0))
+        End If
+    End Sub
+
+    Private Sub checkstart()
+        Dim pows = GetINI("shegui", "power", "", setinipath)
+        If pows = "true" Then
+            Invoke(New Action(Sub() 开机启动设置MenuItem1.Text = "开机启动设置(开)"))
+        Else
+            Invoke(New Action(Sub() 开机启动设置MenuItem1.Text = "开机启动设置(关)"))
+        End If
+    End Sub
+
+    Private Sub threadCheckError()
+        If My.Computer.FileSystem.FileExists(snpath) = False Then
+            MsgBox("未能获取设鬼初始化数据，请检查网络连接后重新启动设鬼。")
+        End If
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        firstopenGo.Start()
+        checkstartgo.Start()
+        threadchk.Start()
+        Timer1.Enabled = True
+        FormFade("in")
+        bgno.Text = bgi
+    End Sub
+
+    ''' <summary>
+    ''' The designer's text fires this too, while star may still be writing bg.jpg; a file that is not
+    ''' a whole picture yet is passed over, and Load's number tries again.
+    ''' </summary>
+    Private Sub bgno_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bgno.TextChanged
+        On Error Resume Next
+        Dim bg As String = Path.Combine(appath, "设鬼初始化", "bg.jpg")
+        If My.Computer.FileSystem.FileExists(bg) Then
+            Me.BackgroundImage = Image.FromFile(bg)
+        End If
+    End Sub
+
+    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+        c = e.X
+        d = e.Y
+    End Sub
+    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+        If c = e.X And d = e.Y Then Exit Sub
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            Me.Left = Me.Left + e.X - c
+            Me.Top = Me.Top + e.Y - d
+        End If
+    End Sub
+    Private Sub Form1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
+        If e.Button = Windows.Forms.MouseButtons.Middle Then
+            mini_Click(sender, e)
+        End If
+    End Sub
+
+    Private Sub mini_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mini.Click, 试试鼠标中键ToolStripMenuItem.Click
+        FormFade("out")
+        Me.WindowState = FormWindowState.Minimized
+        Me.Opacity = 1
+    End Sub
+
+    Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        FormFade("out")
+    End Sub
+    Private Sub Form1_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
+        Application.Exit()
+    End Sub
+    Private Sub 退出设鬼_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 退出设鬼.Click
+        Me.Close()
+    End Sub
+
+    Private Sub 关于设鬼MenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 关于设鬼MenuItem1.Click
+        MsgBox("设鬼助手  版本 " & sheguino.Text)
+    End Sub
+    Private Sub 系统桌面文件夹_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 系统桌面文件夹.Click, Me.DoubleClick
+        On Error Resume Next
+        Process.Start(My.Computer.FileSystem.SpecialDirectories.Desktop)
+    End Sub
+    Private Sub 开机启动设置MenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 开机启动设置MenuItem1.Click
+        开机启动选择.ShowDialog()
+    End Sub
+    Private Sub 设鬼收藏夹_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 设鬼收藏夹.Click, 网址收藏.Click
+        网址收藏夹.Show()
+    End Sub
+    Private Sub 设鬼素材导航_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 设鬼素材导航.Click, 资源大全.Click
+        设鬼导航窗体.Show()
+    End Sub
+    Private Sub 在线工具_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 在线工具.Click
+        toolMenu.Show(在线工具, New Point(0, 在线工具.Height))
+    End Sub
+    Private Sub Mugeda云动画制作ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mugeda云动画制作ToolStripMenuItem.Click
+        Try
+            Process.Start("https://www.mugeda.com/")
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub 网页_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles 网页.MouseEnter, 图像.MouseEnter, 图库.MouseEnter, 灵感.MouseEnter, 图标.MouseEnter, 网页模板.MouseEnter, 模型3D.MouseEnter, 材质贴图.MouseEnter, 影视模板.MouseEnter, 名博微信.MouseEnter, 网盘.MouseEnter, 文库.MouseEnter, 翻译.MouseEnter, 在线工具.MouseEnter, 网址收藏.MouseEnter, 资源大全.MouseEnter
+        Dim senderN As Label = CType(sender, Label)
+        senderN.ForeColor = Color.Gold
+    End Sub
+    Private Sub 网页_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 网页.MouseLeave, 图像.MouseLeave, 图库.MouseLeave, 灵感.MouseLeave, 图标.MouseLeave, 网页模板.MouseLeave, 模型3D.MouseLeave, 材质贴图.MouseLeave, 影视模板.MouseLeave, 名博微信.MouseLeave, 网盘.MouseLeave, 文库.MouseLeave, 翻译.MouseLeave
+        Dim senderN As Label = CType(sender, Label)
+        If senderN.Name <> sosuoLei Then
+            senderN.ForeColor = SystemColors.ButtonFace
+        End If
+    End Sub
+    ''' <summary>
+    ''' Selects the search category: the chosen label turns Gold and the others go back to ButtonFace.
+    ''' </summary>
+    Private Sub 网页_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 网页.Click, 图像.Click, 图库.Click, 灵感.Click, 图标.Click, 网页模板.Click, 模型3D.Click, 材质贴图.Click, 影视模板.Click, 名博微信.Click, 网盘.Click, 文库.Click, 翻译.Click
+        For Each lei As Label In New Label() {网页, 图像, 图库, 灵感, 图标, 网页模板, 模型3D, 材质贴图, 影视模板, 名博微信, 网盘, 文库, 翻译}
+            lei.ForeColor = SystemColors.ButtonFace
+        Next
+        Dim senderN As Label = CType(sender, Label)
+        senderN.ForeColor = Color.Gold
+        sosuoLei = senderN.Name
+    End Sub
+
+    ''' <summary>
+    ''' 网页 uses the engine's web search and 图像 its image search; the other categories search the
+    ''' category's caption with the text. 3D模型 and 材质贴图 load the site in the hidden WebBrowser1,
+    ''' whose DocumentCompleted fills in the site's search box.
+    ''' </summary>
+    Private Sub 百度_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 百度.Click, 好搜.Click, 必应.Click, 有道.Click
+        If sosuotxt.Text = "" Then Return
+        Dim engine As String = CType(sender, Button).Name
+        Dim web, pic As String
+        If engine = "百度" Then
+            web = "https://www.baidu.com/s?wd="
+            pic = "http://image.baidu.com/search/index?tn=baiduimage&word="
+        ElseIf engine = "好搜" Then
+            web = "https://www.so.com/s?q="
+            pic = "http://image.so.com/i?q="
+        ElseIf engine = "必应" Then
+            web = "http://cn.bing.com/search?q="
+            pic = "http://cn.bing.com/images/search?q="
+        Else
+            web = "https://www.sogou.com/web?query="
+            pic = "http://pic.sogou.com/pics?query="
+        End If
+        If sosuoLei = "模型3D" Then
+            sosuoClick.Text = "3D模型云"
+            WebBrowser1.Navigate("http://www.moxingyun.com/")
+        ElseIf sosuoLei = "材质贴图" And (engine = "百度" Or engine = "好搜") Then
+            sosuoClick.Text = "材质模型云"
+            WebBrowser1.Navigate("http://www.moxingyun.com/vray/bzcz/")
+        ElseIf sosuoLei = "材质贴图" Then
+            sosuoClick.Text = "材质3D学院"
+            WebBrowser1.Navigate("http://www.3dxy.com/vray/")
+        Else
+            Try
+                If sosuoLei = "网页" Then
+                    Process.Start(web & Uri.EscapeDataString(sosuotxt.Text))
+                ElseIf sosuoLei = "图像" Then
+                    Process.Start(pic & Uri.EscapeDataString(sosuotxt.Text))
+                Else
+                    Process.Start(web & Uri.EscapeDataString(Controls(sosuoLei).Text & " " & sosuotxt.Text))
+                End If
+            Catch ex As Exception
+            End Try
+        End If
+    End Sub
+    Private Sub sosuotxt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles sosuotxt.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            百度_Click(百度, e)
+        End If
     End Sub
 End Class

@@ -1958,6 +1958,7 @@ Partial Class Form1
         Me.link1.Name = "link1"
         Me.link1.Size = New System.Drawing.Size(87, 17)
         Me.link1.TabIndex = 19
+        Me.link1.Tag = "http://www.hao123.com/"
         Me.link1.Text = "● hao123导航"
         Me.link1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -1971,6 +1972,7 @@ Partial Class Form1
         Me.link2.Name = "link2"
         Me.link2.Size = New System.Drawing.Size(89, 17)
         Me.link2.TabIndex = 20
+        Me.link2.Tag = "http://hao.360.cn/"
         Me.link2.Text = "● 360网址导航"
         Me.link2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -1984,6 +1986,7 @@ Partial Class Form1
         Me.link3.Name = "link3"
         Me.link3.Size = New System.Drawing.Size(56, 17)
         Me.link3.TabIndex = 21
+        Me.link3.Tag = "http://www.nipic.com/"
         Me.link3.Text = "● 昵图网"
         Me.link3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -1997,6 +2000,7 @@ Partial Class Form1
         Me.link4.Name = "link4"
         Me.link4.Size = New System.Drawing.Size(56, 17)
         Me.link4.TabIndex = 22
+        Me.link4.Tag = "http://www.58pic.com/"
         Me.link4.Text = "● 千图网"
         Me.link4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -2010,6 +2014,7 @@ Partial Class Form1
         Me.link8.Name = "link8"
         Me.link8.Size = New System.Drawing.Size(70, 17)
         Me.link8.TabIndex = 26
+        Me.link8.Tag = "https://www.pinterest.com/"
         Me.link8.Text = "● Pinterest"
         Me.link8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -2023,6 +2028,7 @@ Partial Class Form1
         Me.link7.Name = "link7"
         Me.link7.Size = New System.Drawing.Size(69, 17)
         Me.link7.TabIndex = 25
+        Me.link7.Tag = "https://www.behance.net/"
         Me.link7.Text = "● behance"
         Me.link7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -2036,6 +2042,7 @@ Partial Class Form1
         Me.link6.Name = "link6"
         Me.link6.Size = New System.Drawing.Size(68, 17)
         Me.link6.TabIndex = 24
+        Me.link6.Tag = "http://www.redocn.com/"
         Me.link6.Text = "● 红动中国"
         Me.link6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -2049,6 +2056,7 @@ Partial Class Form1
         Me.link5.Name = "link5"
         Me.link5.Size = New System.Drawing.Size(68, 17)
         Me.link5.TabIndex = 23
+        Me.link5.Tag = "http://www.vcg.com/"
         Me.link5.Text = "● 视觉中国"
         Me.link5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '

@@ -31,7 +31,7 @@ Partial Public Class Form1
 #End Region
 
     ''' <summary>
-    ''' These Thread objects are only created here; nothing in this class starts them.
+    ''' Form1_Load starts these threads.
     ''' </summary>
     Dim firstopenGo As New System.Threading.Thread(AddressOf firstopen)
     Dim checkstartgo As New System.Threading.Thread(AddressOf checkstart)

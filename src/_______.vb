@@ -7,7 +7,7 @@ Public Class 有事问设鬼窗口
       ByVal Subject As String, ByVal Content As String, _
       Optional ByVal AttachFile As Hashtable = Nothing) _
       As Boolean
-        Dim MailSmtp As New SmtpClient("smtp.163.com")
+        Dim MailSmtp As New SmtpClient(Form1.GetINI("shegui", "smtpserver", "smtp.163.com", Application.StartupPath & "\设鬼初始化\shegui.ini"))
         MailSmtp.Credentials = New NetworkCredential("sender@mail.example", "YOUR_SMTP_PASSWORD")
 
         Dim MailMsg As New MailMessage

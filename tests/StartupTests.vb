@@ -1,0 +1,29 @@
+Imports System.IO
+
+Public Class StartupTests
+    <Fact>
+    Public Sub IniWritesThenReadsBackAndMissingKeyGivesDefault()
+        Dim f = Stage.Form1()
+        Dim ini = Application.StartupPath & "\设鬼初始化\测试.ini"
+        OnUI(Sub()
+                 f.WriteINI("节", "键", "设鬼值", ini)
+                 f.WriteINI("节", "键", "新值", ini)
+                 f.WriteINI("节", "b", "2", ini)
+                 Assert.Equal("新值", f.GetINI("节", "键", "缺省", ini))
+                 Assert.Equal("2", f.GetINI("节", "B", "缺省", ini))
+                 Assert.Equal("缺省", f.GetINI("节", "无", "缺省", ini))
+                 Assert.Equal("缺省", f.GetINI("无节", "键", "缺省", ini))
+                 Assert.Equal("缺省", f.GetINI("节", "键", "缺省", ini & ".none"))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FirstStartFetchesInitFolderAndShowsForm1()
+        Dim f = Stage.Form1()
+        For Each name In {"shegui.ini", "sn.ini", "sgFont.ttf", "设鬼升级组件.exe", "bg.jpg"}
+            Assert.True(File.Exists(Path.Combine(Init, name)), name)
+        Next
+        Assert.True(f.Visible)
+        Assert.Contains(Messages, Function(m) m.Contains("首次使用设鬼搜索"))
+    End Sub
+End Class
