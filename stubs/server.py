@@ -4,8 +4,9 @@
 - an FTP server (port 2121) that takes any login and stores STOR uploads below htdocs/ into
   ROOT/www.notes-host.example/, the web root of that host;
 - an SMTP server (port 25) that writes each message, decoded, to ROOT/mail/<n>.txt.
-Usage: server.py ROOT [TOOL.exe]. ROOT gets the file host's data from stubs/root, sgFont.ttf from
-Debian's fonts-dejavu-core and TOOL.exe as 设鬼升级组件.exe. Prints "http PORT" once it listens.
+Usage: server.py ROOT [TOOL.exe [PORT]]. ROOT gets the file host's data from stubs/root, sgFont.ttf from
+Debian's fonts-dejavu-core and TOOL.exe as 设鬼升级组件.exe. Prints "http PORT" once it listens;
+PORT, when given, is the HTTP port.
 Stops when killed or when its standard input closes."""
 import email, email.policy, os, shutil, socket, socketserver, sys, threading
 from http.server import BaseHTTPRequestHandler, ThreadingHTTPServer
@@ -136,12 +137,12 @@ def serve(server):
 
 if __name__ == "__main__":
     shutil.copytree(os.path.join(HERE, "root"), ROOT, dirs_exist_ok=True)
-    shutil.copy("/usr/share/fonts/truetype/dejavu/DejaVuSans.ttf", os.path.join(SITE, "sgFont.ttf"))
+    shutil.copy("/usr/share/fonts/truetype/dejavu/DejaVuSerif.ttf", os.path.join(SITE, "sgFont.ttf"))
     if len(sys.argv) > 2:
         shutil.copy(sys.argv[2], os.path.join(SITE, "设鬼升级组件.exe"))
     socketserver.ThreadingTCPServer.allow_reuse_address = True
     serve(socketserver.ThreadingTCPServer(("127.0.0.1", 2121), Ftp))
     serve(socketserver.ThreadingTCPServer(("127.0.0.1", 25), Smtp))
-    http = serve(ThreadingHTTPServer(("127.0.0.1", 0), Http))
+    http = serve(ThreadingHTTPServer(("127.0.0.1", int(sys.argv[3]) if len(sys.argv) > 3 else 0), Http))
     print("http", http.server_address[1], flush=True)
     sys.stdin.read()  # runs until killed or until whoever started it closes its standard input

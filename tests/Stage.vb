@@ -61,10 +61,33 @@ Module Stage
         Return condition()
     End Function
 
+    Private port As String = ""
+
+    ''' <summary>Starts the stand-in server, on the HTTP port it had before when it is started again.</summary>
     Public Sub StartServer()
-        Server = Process.Start(New ProcessStartInfo("python3", """" & Path.Combine(Repo, "stubs", "server.py") & """ """ & Root & """ """ & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tool.exe") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardInput = True})
-        Dim port = Server.StandardOutput.ReadLine().Split(" "c)(1)
+        Server = Process.Start(New ProcessStartInfo("python3", """" & Path.Combine(Repo, "stubs", "server.py") & """ """ & Root & """ """ & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tool.exe") & """ " & port) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardInput = True})
+        port = Server.StandardOutput.ReadLine().Split(" "c)(1)
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & port)
+    End Sub
+
+    Public Sub StopServer()
+        Server.Kill()
+        Server.WaitForExit()
+    End Sub
+
+    ''' <summary>Clicks a control as the user would, raising its Click event.</summary>
+    Public Sub Click(ByVal control As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Runs the action on the UI thread once the dialog about to be shown is up.</summary>
+    Public Sub Later(ByVal action As Action)
+        Dim once As New System.Windows.Forms.Timer With {.Interval = 300}
+        AddHandler once.Tick, Sub()
+                                  once.Stop()
+                                  action()
+                              End Sub
+        once.Start()
     End Sub
 
     ''' <summary>The program's first start: star against the stand-ins, until Form1 shows.</summary>
@@ -74,7 +97,6 @@ Module Stage
         If Directory.Exists(Init) Then Directory.Delete(Init, True)
         Root = Path.Combine(Path.GetTempPath(), "shegui-stage-" & Process.GetCurrentProcess().Id)
         StartServer()
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Server.Kill()
         OnUI(Sub()
                  设鬼助手.My.MyProject.Forms.star.Show()
                  Until(Function() Application.OpenForms.OfType(Of 设鬼助手.Form1).Any(Function(f) f.Visible))

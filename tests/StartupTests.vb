@@ -26,4 +26,20 @@ Public Class StartupTests
         Assert.True(f.Visible)
         Assert.Contains(Messages, Function(m) m.Contains("首次使用设鬼搜索"))
     End Sub
+
+    <Fact>
+    Public Sub SecondStartWithNewUpdateNoFetchesComponentAgain()
+        Dim f = Stage.Form1()
+        Dim exe = Path.Combine(Init, "设鬼升级组件.exe")
+        Dim sn = Path.Combine(Root, "files.example", "sgsearch", "searchSN.ini")
+        File.WriteAllText(exe, "old")
+        File.WriteAllText(sn, File.ReadAllText(sn).Replace("updateNo=1", "updateNo=2"))
+        OnUI(Sub()
+                 Dim again = Forms().star
+                 again.Show()
+                 Assert.True(Until(Function() again.IsDisposed))
+             End Sub)
+        Assert.Equal(File.ReadAllBytes(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tool.exe")), File.ReadAllBytes(exe))
+        Assert.Equal("2", f.GetINI("shegui", "updateNo", "", Path.Combine(Init, "shegui.ini")))
+    End Sub
 End Class
