@@ -156,6 +156,7 @@ Public Class 网站图标提取
             ' "FAVICON" and "HREF=" also match.
             If InStr(ird, "favicon") Then
                 On Error Resume Next
+                ic = Mid(ird, InStr(ird, "href="))
                 If ic.Substring(0, 6) = "href=""" Then
                     ic = Split(ird, "href=""")(1)
                     ic = Split(ic, """")(0)

@@ -14,10 +14,7 @@ Public Class 设鬼便签
     Private Sub 设鬼便签_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         For i As Integer = 0 To 6
             If My.Computer.FileSystem.FileExists(便签文件(i)) Then
-                Try
-                    页(i).LoadFile(便签文件(i))
-                Catch ex As Exception
-                End Try
+                页(i).Text = System.IO.File.ReadAllText(便签文件(i))
             End If
         Next
         TabControl1.SelectedIndex = Weekday(Now, FirstDayOfWeek.Monday) - 1
@@ -26,7 +23,7 @@ Public Class 设鬼便签
     Private Sub 设鬼便签_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         System.IO.Directory.CreateDirectory(Application.StartupPath & "\设鬼初始化\" & Form1.登陆同步.Text & "\")
         For i As Integer = 0 To 6
-            页(i).SaveFile(便签文件(i))
+            System.IO.File.WriteAllText(便签文件(i), 页(i).Text)
         Next
         If Form1.登陆同步.Text <> "登陆同步" Then
             Form1.UpNote()

@@ -25,7 +25,11 @@ static char *read_file(const char *name)
     fseek(f, 0, SEEK_END);
     long n = ftell(f);
     fseek(f, 0, SEEK_SET);
-    data = malloc(n + 1);
+    /* A folder opens too, but has no size to read: it reads as a missing file. */
+    if (n < 0 || !(data = malloc(n + 1))) {
+        fclose(f);
+        return NULL;
+    }
     n = (long)fread(data, 1, n, f);
     data[n] = 0;
     fclose(f);
