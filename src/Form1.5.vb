@@ -146,11 +146,11 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub 登陆同步_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 有事问设鬼.MouseDown, 注册.MouseDown, 登陆同步.MouseDown
+    Private Sub 登陆同步_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 有事问设鬼.MouseDown, 注册.MouseDown, 登陆同步.MouseDown, 在线工具.MouseDown, 网址收藏.MouseDown, 资源大全.MouseDown
         Dim senderN As Label = CType(sender, Label)
         senderN.ForeColor = SystemColors.ButtonFace
     End Sub
-    Private Sub 登陆同步_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 有事问设鬼.MouseLeave, 注册.MouseLeave, 登陆同步.MouseLeave
+    Private Sub 登陆同步_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 有事问设鬼.MouseLeave, 注册.MouseLeave, 登陆同步.MouseLeave, 在线工具.MouseLeave, 网址收藏.MouseLeave, 资源大全.MouseLeave
         Dim senderN As Label = CType(sender, Label)
         senderN.ForeColor = SystemColors.ButtonFace
     End Sub
@@ -158,7 +158,7 @@ Partial Public Class Form1
         Dim senderN As Label = CType(sender, Label)
         senderN.ForeColor = Color.Gold
     End Sub
-    Private Sub 登陆同步_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 有事问设鬼.MouseUp, 注册.MouseUp, 登陆同步.MouseUp
+    Private Sub 登陆同步_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 有事问设鬼.MouseUp, 注册.MouseUp, 登陆同步.MouseUp, 在线工具.MouseUp, 网址收藏.MouseUp, 资源大全.MouseUp
         Dim senderN As Label = CType(sender, Label)
         senderN.ForeColor = SystemColors.ButtonFace
     End Sub

@@ -13,10 +13,12 @@ Public Class login
             Return
         End If
         Dim wclient As WebClient = New WebClient()
-        ' A user with no favourites on the server is a new user, so a failed download is ignored.
+        ' A user with no favourites on the server is a new user, who starts with an empty fav.txt
+        ' (注销 uploads it, and another user's favourites must not stay behind in it).
         Try
             wclient.DownloadFile("http://www.notes-host.example/dateUs/" & TextBox1.Text & ".txt", Application.StartupPath + "\设鬼初始化\fav.txt")
         Catch ex As Exception
+            System.IO.File.WriteAllText(Application.StartupPath + "\设鬼初始化\fav.txt", "")
         End Try
         wclient.Dispose()
         Form1.登陆同步.Text = TextBox1.Text

@@ -112,7 +112,14 @@ Public Class WindowsTests
         Assert.Equal("小张", f.登陆同步.Text)
         Assert.Contains("netname1=小张的站", File.ReadAllText(Path.Combine(Init, "fav.txt")))
         Assert.Equal("Fri", File.ReadAllText(Path.Combine(Init, "小张", "Fri.xaml")))
-        OnUI(Sub() f.登陆同步.Text = "登陆同步")
+        OnUI(Sub()
+                 Dim dialog = Forms().login
+                 dialog.Show()
+                 dialog.TextBox1.Text = "新来的"
+                 Click(dialog.Button1)
+                 f.登陆同步.Text = "登陆同步"
+             End Sub)
+        Assert.Equal("", File.ReadAllText(Path.Combine(Init, "fav.txt")))
     End Sub
 
     <Fact>
@@ -125,6 +132,9 @@ Public Class WindowsTests
                      Click(f.便签)
                      Assert.Equal(Weekday(Now, FirstDayOfWeek.Monday) - 1, notes.TabControl1.SelectedIndex)
                      notes.页(2).Text = user & "的周三"
+                     Click(notes.说明)
+                     Assert.Contains("周一", Forms().便签使用说明.Label2.Text)
+                     Forms().便签使用说明.Close()
                      notes.Close()
                      notes = Forms().设鬼便签
                      Click(f.便签)
