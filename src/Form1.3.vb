@@ -214,7 +214,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub 屏幕涂鸦_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 屏幕涂鸦.Click
         On Error Resume Next
-        System.Diagnostics.Process.Start(Application.StartupPath & "\设鬼初始化\screenpaint.exe ")
+        System.Diagnostics.Process.Start(Application.StartupPath & "\设鬼初始化\screenpaint.exe")
     End Sub
 
     ''' <summary>

@@ -94,6 +94,23 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub ToolbarStartsTheLocalTools()
+        Dim log = Path.Combine(Init, "tools.log")
+        Dim f = Stage.Form1()
+        For Each tool In {"GetColor.exe", "screenpaint.exe", "fastCapture.exe"}
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tool.exe"), Path.Combine(Init, tool), True)
+        Next
+        If File.Exists(log) Then File.Delete(log)
+        OnUI(Sub()
+                 Click(f.屏幕取色)
+                 Click(f.屏幕涂鸦)
+                 Click(f.高清截屏)
+                 Assert.True(Until(Function() File.Exists(log) AndAlso File.ReadAllLines(log).Length = 3))
+             End Sub)
+        Assert.Equal({"GetColor.exe", "fastCapture.exe", "screenpaint.exe"}, File.ReadAllLines(log).Select(Function(l) l.Trim()).OrderBy(Function(l) l, StringComparer.Ordinal))
+    End Sub
+
+    <Fact>
     Public Sub StartOnBootDialogWritesRunValueAndPower()
         Dim f = Stage.Form1()
         Dim run = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Run"

@@ -66,7 +66,9 @@ Module Stage
     ''' <summary>Starts the stand-in server, on the HTTP port it had before when it is started again.</summary>
     Public Sub StartServer()
         Server = Process.Start(New ProcessStartInfo("python3", """" & Path.Combine(Repo, "stubs", "server.py") & """ """ & Root & """ """ & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tool.exe") & """ " & port) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardInput = True})
-        port = Server.StandardOutput.ReadLine().Split(" "c)(1)
+        Dim ready = Server.StandardOutput.ReadLine()
+        If ready Is Nothing Then Throw New Exception("the stand-in server did not start: are ports 2121 and 25 taken?")
+        port = ready.Split(" "c)(1)
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & port)
     End Sub
 
