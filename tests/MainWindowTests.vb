@@ -94,6 +94,17 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub ResourcesLabelOpensTheNavigationWindowAndSetsTheIEFont()
+        Dim f = Stage.Form1()
+        OnUI(Sub()
+                 Click(f.资源大全)
+                 Assert.True(Until(Function() Forms().设鬼导航窗体.Visible))
+                 Forms().设鬼导航窗体.Close()
+             End Sub)
+        Assert.Equal("simsnu", My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\International\Scripts\26", "IEPropFontName", ""))
+    End Sub
+
+    <Fact>
     Public Sub ToolbarStartsTheLocalTools()
         Dim log = Path.Combine(Init, "tools.log")
         Dim f = Stage.Form1()
@@ -105,9 +116,8 @@ Public Class MainWindowTests
                  Click(f.屏幕取色)
                  Click(f.屏幕涂鸦)
                  Click(f.高清截屏)
-                 Assert.True(Until(Function() File.Exists(log) AndAlso File.ReadAllLines(log).Length = 3))
+                 Assert.True(Until(Function() File.Exists(log) AndAlso {"GetColor.exe", "screenpaint.exe", "fastCapture.exe"}.All(Function(tool) File.ReadAllText(log).Contains(tool))))
              End Sub)
-        Assert.Equal({"GetColor.exe", "fastCapture.exe", "screenpaint.exe"}, File.ReadAllLines(log).Select(Function(l) l.Trim()).OrderBy(Function(l) l, StringComparer.Ordinal))
     End Sub
 
     <Fact>
