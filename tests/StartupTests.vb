@@ -42,4 +42,21 @@ Public Class StartupTests
         Assert.Equal(File.ReadAllBytes(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tool.exe")), File.ReadAllBytes(exe))
         Assert.Equal("2", f.GetINI("shegui", "updateNo", "", Path.Combine(Init, "shegui.ini")))
     End Sub
+
+    <Fact>
+    Public Sub MainWindowWithoutSnIniTellsTheUserOnce()
+        Stage.Start()
+        Dim sn = Path.Combine(Init, "sn.ini")
+        File.Move(sn, sn & ".away")
+        Try
+            OnUI(Sub()
+                     Dim another As New 设鬼助手.Form1()
+                     another.Show()
+                     Assert.True(Until(Function() Messages.Any(Function(m) m.StartsWith("未能获取设鬼初始化数据"))))
+                     another.Dispose()
+                 End Sub)
+        Finally
+            File.Move(sn & ".away", sn)
+        End Try
+    End Sub
 End Class
