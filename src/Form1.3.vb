@@ -20,9 +20,11 @@ Partial Public Class Form1
             ' The done check runs before the fill step. So the page load that triggers the fill,
             ' and sets the done state, never opens a browser in that same event.
             If sosuoClick.Text = "3D模型云" Then
-                ' This requires the page to have an element whose id or name is "key".
-                ' Document.All.Item returns Nothing otherwise, and nothing here handles that.
-                WebBrowser1.Document.All.Item("key").SetAttribute("value", sosuotxt.Text)
+                ' The page's element whose id or name is "key" gets the text. Document.All.Item
+                ' returns Nothing when the page has none, and then there is nothing to fill.
+                If WebBrowser1.Document.All.Item("key") IsNot Nothing Then
+                    WebBrowser1.Document.All.Item("key").SetAttribute("value", sosuotxt.Text)
+                End If
                 For Each link As HtmlElement In WebBrowser1.Document.GetElementsByTagName("input")
                     ' MSHTML exposes the class attribute under the name "className". Option
                     ' Compare Text makes the match case-insensitive, but the class string must

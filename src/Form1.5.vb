@@ -113,7 +113,10 @@ Partial Public Class Form1
             Dim wclient As WebClient = New WebClient()
             wclient.Credentials = New NetworkCredential("YOUR_FTP_USER", "YOUR_FTP_PASSWORD")
             Dim ftpserver As String = GetINI("shegui", "ftpserver", "203.0.113.10", setinipath)
-            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/dateUs/" + tmpvar + ".txt", Application.StartupPath + "\设鬼初始化\fav.txt")
+            Try
+                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/dateUs/" + tmpvar + ".txt", Application.StartupPath + "\设鬼初始化\fav.txt")
+            Catch ex As Exception
+            End Try
             Try
                 wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Mon.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Mon.xaml")
             Catch ex As Exception
@@ -201,16 +204,37 @@ Partial Public Class Form1
                 System.IO.Directory.CreateDirectory(Application.StartupPath + "\设鬼初始化\" + 登陆同步.Text + "\")
             End If
             Dim wclient As WebClient = New WebClient()
+            ' Each day comes on its own, and is written only once it has arrived: a day that the
+            ' notes host doesn't have, or can't send, keeps the note that is here.
             Try
-                wclient.DownloadFile("http://www.notes-host.example/sgNotesBac/" & 登陆同步.Text & "Mon.xaml", Application.StartupPath + "\设鬼初始化\" + 登陆同步.Text + "\Mon.xaml")
-                wclient.DownloadFile("http://www.notes-host.example/sgNotesBac/" & 登陆同步.Text & "Tues.xaml", Application.StartupPath + "\设鬼初始化\" + 登陆同步.Text + "\Tues.xaml")
-                wclient.DownloadFile("http://www.notes-host.example/sgNotesBac/" & 登陆同步.Text & "Wedn.xaml", Application.StartupPath + "\设鬼初始化\" + 登陆同步.Text + "\Wedn.xaml")
-                wclient.DownloadFile("http://www.notes-host.example/sgNotesBac/" & 登陆同步.Text & "Thur.xaml", Application.StartupPath + "\设鬼初始化\" + 登陆同步.Text + "\Thur.xaml")
-                wclient.DownloadFile("http://www.notes-host.example/sgNotesBac/" & 登陆同步.Text & "Fri.xaml", Application.StartupPath + "\设鬼初始化\" + 登陆同步.Text + "\Fri.xaml")
-                wclient.DownloadFile("http://www.notes-host.example/sgNotesBac/" & 登陆同步.Text & "Sat.xaml", Application.StartupPath + "\设鬼初始化\" + 登陆同步.Text + "\Sat.xaml")
-                wclient.DownloadFile("http://www.notes-host.example/sgNotesBac/" & 登陆同步.Text & "Sun.xaml", Application.StartupPath + "\设鬼初始化\" + 登陆同步.Text + "\Sun.xaml")
+                File.WriteAllBytes(Application.StartupPath + "\设鬼初始化\" + 登陆同步.Text + "\Mon.xaml", wclient.DownloadData("http://www.notes-host.example/sgNotesBac/" & 登陆同步.Text & "Mon.xaml"))
             Catch ex As Exception
             End Try
+            Try
+                File.WriteAllBytes(Application.StartupPath + "\设鬼初始化\" + 登陆同步.Text + "\Tues.xaml", wclient.DownloadData("http://www.notes-host.example/sgNotesBac/" & 登陆同步.Text & "Tues.xaml"))
+            Catch ex As Exception
+            End Try
+            Try
+                File.WriteAllBytes(Application.StartupPath + "\设鬼初始化\" + 登陆同步.Text + "\Wedn.xaml", wclient.DownloadData("http://www.notes-host.example/sgNotesBac/" & 登陆同步.Text & "Wedn.xaml"))
+            Catch ex As Exception
+            End Try
+            Try
+                File.WriteAllBytes(Application.StartupPath + "\设鬼初始化\" + 登陆同步.Text + "\Thur.xaml", wclient.DownloadData("http://www.notes-host.example/sgNotesBac/" & 登陆同步.Text & "Thur.xaml"))
+            Catch ex As Exception
+            End Try
+            Try
+                File.WriteAllBytes(Application.StartupPath + "\设鬼初始化\" + 登陆同步.Text + "\Fri.xaml", wclient.DownloadData("http://www.notes-host.example/sgNotesBac/" & 登陆同步.Text & "Fri.xaml"))
+            Catch ex As Exception
+            End Try
+            Try
+                File.WriteAllBytes(Application.StartupPath + "\设鬼初始化\" + 登陆同步.Text + "\Sat.xaml", wclient.DownloadData("http://www.notes-host.example/sgNotesBac/" & 登陆同步.Text & "Sat.xaml"))
+            Catch ex As Exception
+            End Try
+            Try
+                File.WriteAllBytes(Application.StartupPath + "\设鬼初始化\" + 登陆同步.Text + "\Sun.xaml", wclient.DownloadData("http://www.notes-host.example/sgNotesBac/" & 登陆同步.Text & "Sun.xaml"))
+            Catch ex As Exception
+            End Try
+            wclient.Dispose()
         End If
     End Sub
 

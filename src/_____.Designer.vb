@@ -553,7 +553,7 @@ Partial Class 自定义网址
         Me.webadd15.ForeColor = System.Drawing.Color.Gray
         Me.webadd15.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.webadd15.Location = New System.Drawing.Point(870, 288)
-        Me.webadd15.MaxLength = 20
+        Me.webadd15.MaxLength = 32767
         Me.webadd15.Multiline = True
         Me.webadd15.Name = "webadd15"
         Me.webadd15.Size = New System.Drawing.Size(119, 38)
@@ -565,7 +565,7 @@ Partial Class 自定义网址
         Me.webadd12.ForeColor = System.Drawing.Color.Gray
         Me.webadd12.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.webadd12.Location = New System.Drawing.Point(287, 288)
-        Me.webadd12.MaxLength = 20
+        Me.webadd12.MaxLength = 32767
         Me.webadd12.Multiline = True
         Me.webadd12.Name = "webadd12"
         Me.webadd12.Size = New System.Drawing.Size(119, 38)
@@ -601,7 +601,7 @@ Partial Class 自定义网址
         Me.webadd14.ForeColor = System.Drawing.Color.Gray
         Me.webadd14.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.webadd14.Location = New System.Drawing.Point(674, 288)
-        Me.webadd14.MaxLength = 20
+        Me.webadd14.MaxLength = 32767
         Me.webadd14.Multiline = True
         Me.webadd14.Name = "webadd14"
         Me.webadd14.Size = New System.Drawing.Size(119, 38)
@@ -613,7 +613,7 @@ Partial Class 自定义网址
         Me.webadd11.ForeColor = System.Drawing.Color.Gray
         Me.webadd11.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.webadd11.Location = New System.Drawing.Point(93, 288)
-        Me.webadd11.MaxLength = 20
+        Me.webadd11.MaxLength = 32767
         Me.webadd11.Multiline = True
         Me.webadd11.Name = "webadd11"
         Me.webadd11.Size = New System.Drawing.Size(119, 38)
@@ -649,7 +649,7 @@ Partial Class 自定义网址
         Me.webadd13.ForeColor = System.Drawing.Color.Gray
         Me.webadd13.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.webadd13.Location = New System.Drawing.Point(480, 288)
-        Me.webadd13.MaxLength = 20
+        Me.webadd13.MaxLength = 32767
         Me.webadd13.Multiline = True
         Me.webadd13.Name = "webadd13"
         Me.webadd13.Size = New System.Drawing.Size(119, 38)
@@ -661,7 +661,7 @@ Partial Class 自定义网址
         Me.webadd10.ForeColor = System.Drawing.Color.Gray
         Me.webadd10.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.webadd10.Location = New System.Drawing.Point(870, 191)
-        Me.webadd10.MaxLength = 20
+        Me.webadd10.MaxLength = 32767
         Me.webadd10.Multiline = True
         Me.webadd10.Name = "webadd10"
         Me.webadd10.Size = New System.Drawing.Size(119, 38)
@@ -1091,7 +1091,7 @@ Partial Class 自定义网址
         Me.webadd18.ForeColor = System.Drawing.Color.Gray
         Me.webadd18.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.webadd18.Location = New System.Drawing.Point(480, 386)
-        Me.webadd18.MaxLength = 20
+        Me.webadd18.MaxLength = 32767
         Me.webadd18.Multiline = True
         Me.webadd18.Name = "webadd18"
         Me.webadd18.Size = New System.Drawing.Size(119, 38)
@@ -1115,7 +1115,7 @@ Partial Class 自定义网址
         Me.webadd16.ForeColor = System.Drawing.Color.Gray
         Me.webadd16.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.webadd16.Location = New System.Drawing.Point(93, 386)
-        Me.webadd16.MaxLength = 20
+        Me.webadd16.MaxLength = 32767
         Me.webadd16.Multiline = True
         Me.webadd16.Name = "webadd16"
         Me.webadd16.Size = New System.Drawing.Size(119, 38)
@@ -1127,7 +1127,7 @@ Partial Class 自定义网址
         Me.webadd19.ForeColor = System.Drawing.Color.Gray
         Me.webadd19.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.webadd19.Location = New System.Drawing.Point(674, 386)
-        Me.webadd19.MaxLength = 20
+        Me.webadd19.MaxLength = 32767
         Me.webadd19.Multiline = True
         Me.webadd19.Name = "webadd19"
         Me.webadd19.Size = New System.Drawing.Size(119, 38)
@@ -1163,7 +1163,7 @@ Partial Class 自定义网址
         Me.webadd17.ForeColor = System.Drawing.Color.Gray
         Me.webadd17.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.webadd17.Location = New System.Drawing.Point(287, 386)
-        Me.webadd17.MaxLength = 20
+        Me.webadd17.MaxLength = 32767
         Me.webadd17.Multiline = True
         Me.webadd17.Name = "webadd17"
         Me.webadd17.Size = New System.Drawing.Size(119, 38)
@@ -1175,7 +1175,7 @@ Partial Class 自定义网址
         Me.webadd20.ForeColor = System.Drawing.Color.Gray
         Me.webadd20.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.webadd20.Location = New System.Drawing.Point(870, 386)
-        Me.webadd20.MaxLength = 20
+        Me.webadd20.MaxLength = 32767
         Me.webadd20.Multiline = True
         Me.webadd20.Name = "webadd20"
         Me.webadd20.Size = New System.Drawing.Size(119, 38)

@@ -693,27 +693,30 @@ Public Class 自定义网址
 
         ' Any result other than "True" decodes the page with Encoding.Default, the system ANSI
         ' code page.
-        If webcode = "True" Then
-            ' A second request for the same URL. It and the title split below are outside the Try,
-            ' so an exception from here on propagates out of the handler and the boxes stay
-            ' unchanged.
-            Dim readerutf8 As StreamReader = New StreamReader(HttpReq.OpenRead(wurl), System.Text.Encoding.UTF8)
-            Dim result As String = readerutf8.ReadToEnd
-            ' Takes the text between the first "<title>" and the next "</title>". For example,
-            ' "<title>Home</title>" gives "Home". Split compares case-sensitively here. The tag
-            ' must appear exactly as lowercase "<title>" with no attributes, or index 1 does not
-            ' exist.
-            wname = Split(result, "<title>")(1)
-            wname = Split(wname, "</title>")(0)
-            readerutf8.Close()
-        Else
-            Dim readerutf9 As StreamReader = New StreamReader(HttpReq.OpenRead(wurl), System.Text.Encoding.Default)
-            Dim result As String = readerutf9.ReadToEnd
-            ' Same title extraction as the UTF-8 branch, on text decoded with the ANSI code page.
-            wname = Split(result, "<title>")(1)
-            wname = Split(wname, "</title>")(0)
-            readerutf9.Close()
-        End If
+        Try
+            If webcode = "True" Then
+                ' A second request for the same URL. If it or the title split below fails, the
+                ' same message shows and the boxes stay unchanged.
+                Dim readerutf8 As StreamReader = New StreamReader(HttpReq.OpenRead(wurl), System.Text.Encoding.UTF8)
+                Dim result As String = readerutf8.ReadToEnd
+                ' Takes the text between the first "<title>" and the next "</title>". For example,
+                ' "<title>Home</title>" gives "Home". Option Compare Text makes Split ignore case.
+                ' The tag must appear as "<title>" with no attributes, or index 1 does not exist.
+                wname = Split(result, "<title>")(1)
+                wname = Split(wname, "</title>")(0)
+                readerutf8.Close()
+            Else
+                Dim readerutf9 As StreamReader = New StreamReader(HttpReq.OpenRead(wurl), System.Text.Encoding.Default)
+                Dim result As String = readerutf9.ReadToEnd
+                ' Same title extraction as the UTF-8 branch, on text decoded with the ANSI code page.
+                wname = Split(result, "<title>")(1)
+                wname = Split(wname, "</title>")(0)
+                readerutf9.Close()
+            End If
+        Catch exp As Exception
+            MsgBox("无法获取该网址标题，请手动输入。")
+            Exit Sub
+        End Try
         ' Only the paste buttons are wired to this handler, so sender is always a Button.
         ty = sender
 

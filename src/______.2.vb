@@ -57,9 +57,11 @@ Public Class 开机启动选择
             Form1.开机启动设置MenuItem1.Text = "开机启动设置(开)"
             Me.Close()
         Else
-            ' With throwOnMissingValue set to True, this throws if the Run entry is already
-            ' absent.
-            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue(appName, True)
+            ' With throwOnMissingValue set to False, a Run entry that is already absent counts as
+            ' removed.
+            Using run = My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                run.DeleteValue(appName, False)
+            End Using
             MsgBox("已成功取消自启!")
             sslcs = "false"
             WriteINI("shegui", "power", sslcs, setinipath)

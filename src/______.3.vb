@@ -27,6 +27,8 @@ Public Class 网站图标提取
         TextBox1.Text = My.Computer.Clipboard.GetText
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' The earlier preview lets go of its file, so that the same site can be fetched again.
+        If Button6.BackgroundImage IsNot Nothing Then Button6.BackgroundImage.Dispose()
         Button6.BackgroundImage = Nothing
         On Error Resume Next
         Dim DIY_ico As String
@@ -42,9 +44,9 @@ Public Class 网站图标提取
         Dim 底层 As String
         底层 = 前缀 & "//" & 域名分区
         DIY_ico = 底层 & "/favicon.ico"
-        ' When the ping fails nothing is downloaded, and the preview stays empty because it was
+        ' When no network is up nothing is downloaded, and the preview stays empty because it was
         ' cleared above.
-        If My.Computer.Network.Ping(DIY_ico) = True Then
+        If My.Computer.Network.IsAvailable = True Then
             If My.Computer.FileSystem.DirectoryExists(path & "\设鬼初始化\favicon\") Then
                 ' The saved file is named after the host, for example "a.com.ico", so fetching the
                 ' same site again writes to the same file.
@@ -128,12 +130,14 @@ Public Class 网站图标提取
         End Try
     End Function
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        If Button6.BackgroundImage IsNot Nothing Then Button6.BackgroundImage.Dispose()
         Button6.BackgroundImage = Nothing
         Dim hh2h As New Net.WebClient
         Dim hh2 As String
         hh2 = TextBox1.Text
-        ' On Error is not active yet here, so a failure to open or read the page raises an
-        ' exception out of this handler. The page is always decoded as UTF-8.
+        ' A page that can't be opened or read goes to 打不开, which lets go of the reader and shows
+        ' the failure. The page is always decoded as UTF-8.
+        On Error GoTo 打不开
         Dim hh1 As New System.IO.StreamReader(hh2h.OpenRead(hh2), System.Text.Encoding.UTF8)
         Dim byj As String
         byj = hh1.ReadToEnd()
@@ -195,7 +199,7 @@ Public Class 网站图标提取
                     End If
                 Else
                     If My.Computer.FileSystem.DirectoryExists(path & "\设鬼初始化\favicon\") Then
-                        wc.DownloadFile("http:" & ic, path & "\设鬼初始化\favicon\" & 图标文件名(ic))
+                        wc.DownloadFile(New Uri(New Uri(hh2), ic).AbsoluteUri, path & "\设鬼初始化\favicon\" & 图标文件名(ic))
                         If My.Computer.FileSystem.FileExists(path & "\设鬼初始化\favicon\" & 图标文件名(ic)) Then
                             TextBox1.Text = "提取成功"
                             Button6.BackgroundImage = Image.FromFile(path & "\设鬼初始化\favicon\" & 图标文件名(ic))
@@ -207,7 +211,7 @@ Public Class 网站图标提取
                         End If
                     Else
                         System.IO.Directory.CreateDirectory(path & "\设鬼初始化\favicon\")
-                        wc.DownloadFile("http:" & ic, path & "\设鬼初始化\favicon\" & 图标文件名(ic))
+                        wc.DownloadFile(New Uri(New Uri(hh2), ic).AbsoluteUri, path & "\设鬼初始化\favicon\" & 图标文件名(ic))
                         If My.Computer.FileSystem.FileExists(path & "\设鬼初始化\favicon\" & 图标文件名(ic)) Then
                             '执行刷新
                             TextBox1.Text = "提取成功"
@@ -223,6 +227,11 @@ Public Class 网站图标提取
             End If
             ij = ij + 1     '当需要进行循环的语句执行完毕后，一定不要忘了将循环变量加1。
         End While
+        Exit Sub
+打不开:
+        If hh1 IsNot Nothing Then hh1.Close()
+        TextBox1.Text = "这网站太牛了，设鬼也无能为力"
+        Button6.Text = "XX"
     End Sub
     ''' <summary>
     ''' XCLOSE is the form's CancelButton and sits above the visible area, so Esc closes the form

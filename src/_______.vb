@@ -14,7 +14,7 @@ Public Class 有事问设鬼窗口
         MailMsg.SubjectEncoding = System.Text.Encoding.GetEncoding("GB2312")   '编码格式，中文邮件不会乱码
         MailMsg.BodyEncoding = System.Text.Encoding.GetEncoding("GB2312")      '编码格式，防止发送乱码据说.Net2.0Beta2已解决此问题
         MailMsg.Priority = MailPriority.Normal
-        MailMsg.IsBodyHtml = True '是否是HTML邮件
+        MailMsg.IsBodyHtml = False '是否是HTML邮件
         MailMsg.From = New MailAddress("sender@mail.example") '发件人邮箱地址
         MailMsg.To.Add("feedback@mail.example") '收件人的邮箱
         MailMsg.Subject = Subject '邮件标题

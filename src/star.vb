@@ -137,6 +137,7 @@ Public Class star
     Private Sub star_Load(sender As Object, e As EventArgs) Handles Me.Load
         myWebClient = New WebClient()
         AddHandler myWebClient.DownloadProgressChanged, New DownloadProgressChangedEventHandler(AddressOf ShowDownProgress)
+        AddHandler myWebClient.DownloadFileCompleted, New System.ComponentModel.AsyncCompletedEventHandler(AddressOf DownLoadCompleted)
         DownLoadFiles()
     End Sub
 
@@ -156,6 +157,14 @@ Public Class star
             Form1.Show()
             Me.Close()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' The picture's download has ended, done or failed, and the progress may never have shown 100.
+    ''' </summary>
+    Private Sub DownLoadCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs)
+        Form1.Show()
+        Me.Close()
     End Sub
 
     Private Sub star_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint

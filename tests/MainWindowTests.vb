@@ -126,7 +126,9 @@ Public Class MainWindowTests
         Dim run = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Run"
         Dim name = Path.GetFileName(Application.ExecutablePath)
         f.WriteINI("shegui", "power", "false", Path.Combine(Init, "shegui.ini"))
-        For Each turnOn In {True, False}
+        For Each turnOn In {True, False, False}
+            ' The last time the file still says on, but the Run value is gone already.
+            If Not turnOn AndAlso My.Computer.Registry.GetValue(run, name, Nothing) Is Nothing Then f.WriteINI("shegui", "power", "true", Path.Combine(Init, "shegui.ini"))
             OnUI(Sub()
                      Later(Sub()
                                Dim dialog = Application.OpenForms.OfType(Of 设鬼助手.开机启动选择).Single()

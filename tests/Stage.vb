@@ -82,6 +82,13 @@ Module Stage
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Types the text into the box as the keyboard does, a WM_CHAR a character.</summary>
+    Public Sub Type(ByVal box As Control, ByVal text As String)
+        For Each ch In text
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(ch)), IntPtr.Zero)})
+        Next
+    End Sub
+
     ''' <summary>Runs the action on the UI thread once the dialog about to be shown is up.</summary>
     Public Sub Later(ByVal action As Action)
         Dim once As New System.Windows.Forms.Timer With {.Interval = 300}

@@ -44,6 +44,24 @@ Public Class StartupTests
     End Sub
 
     <Fact>
+    Public Sub StartWhoseBackgroundPictureFailsStillOpensTheMainWindow()
+        Dim f = Stage.Form1()
+        Dim bg = Path.Combine(Root, "files.example", "sgsearch", "bg.jpg")
+        File.Move(bg, bg & ".away")
+        Try
+            OnUI(Sub()
+                     Dim again = Forms().star
+                     again.Show()
+                     Assert.True(Until(Function() again.IsDisposed))
+                 End Sub)
+            Assert.True(f.Visible)
+        Finally
+            File.Move(bg & ".away", bg)
+            File.Copy(bg, Path.Combine(Init, "bg.jpg"), True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub MainWindowWithoutSnIniTellsTheUserOnce()
         Stage.Start()
         Dim sn = Path.Combine(Init, "sn.ini")

@@ -17,6 +17,17 @@ Public Class SyncTests
         Dim web As New WebClient With {.Encoding = Text.Encoding.UTF8}
         Assert.Contains("netname1=设鬼", web.DownloadString("http://www.notes-host.example/dateUs/老王.txt"))
         Assert.Equal("周一的便签", web.DownloadString("http://www.notes-host.example/sgNotesBac/老王Mon.xaml"))
+
+        StopServer()
+        Try
+            OnUI(Sub()
+                     f.登陆同步.Text = "老王"
+                     Click(f.注册)
+                     Assert.Equal("登陆同步", f.登陆同步.Text)
+                 End Sub)
+        Finally
+            StartServer()
+        End Try
     End Sub
 
     <Fact>

@@ -17,6 +17,9 @@ Public Class WindowsTests
                   dialog.webadd2.Text = "http://www.b.example/"
                   dialog.webname3.Text = "无址"
                   dialog.webadd3.Text = ""
+                  dialog.webname15.Text = "长址"
+                  dialog.webadd15.Text = ""
+                  Type(dialog.webadd15, "http://www.c.example/a/long/path.html")
                   Click(dialog.B保存)
               End Sub)
         Click(fav.管理)
@@ -40,6 +43,7 @@ Public Class WindowsTests
                  End Sub)
             Dim ini = If(user = "登陆同步", Path.Combine(Init, "shegui.ini"), Path.Combine(Init, "fav.txt"))
             Assert.Equal("http://www.b.example/", f.GetINI(If(user = "登陆同步", "shegui", "fav"), "netadd2", "", ini))
+            Assert.Equal("http://www.c.example/a/long/path.html", f.GetINI(If(user = "登陆同步", "shegui", "fav"), "netadd15", "", ini))
         Next
     End Sub
 
@@ -48,6 +52,7 @@ Public Class WindowsTests
         Serve("www.site.example", "utf8.html", Text.Encoding.UTF8.GetBytes("<html><head><meta charset=""utf-8""><title>设鬼素材站</title></head></html>"))
         Serve("www.site.example", "gb.html", Text.Encoding.ASCII.GetBytes("<html><head><meta http-equiv=""Content-Type"" content=""text/html; charset=gb2312""><title>GB Site</title></head></html>"))
         Serve("www.site.example", "bare.html", Text.Encoding.ASCII.GetBytes("<html><head><title>Bare</title></head></html>"))
+        Serve("www.site.example", "lang.html", Text.Encoding.ASCII.GetBytes("<html><head><meta charset=""utf-8""><title lang=""en"">Lang</title></head></html>"))
         Stage.Start()
         OnUI(Sub()
                  Dim dialog = Forms().自定义网址
@@ -58,10 +63,13 @@ Public Class WindowsTests
                      Assert.Equal("http://www.site.example/" & page, dialog.webadd5.Text)
                      Assert.Equal(If(page = "utf8.html", "设鬼素材站", "GB Site"), dialog.webname5.Text)
                  Next
-                 My.Computer.Clipboard.SetText("http://www.site.example/bare.html")
-                 Click(dialog.paste5)
-                 Assert.Equal("无法获取该网址标题，请手动输入。", Messages.Last())
-                 Assert.Equal("GB Site", dialog.webname5.Text)
+                 For Each page In {"bare.html", "lang.html"}
+                     Dim told = Messages.Count
+                     My.Computer.Clipboard.SetText("http://www.site.example/" & page)
+                     Click(dialog.paste5)
+                     Assert.Equal({told + 1, "无法获取该网址标题，请手动输入。"}, {Messages.Count, Messages.Last()})
+                     Assert.Equal("GB Site", dialog.webname5.Text)
+                 Next
                  dialog.Close()
              End Sub)
     End Sub
@@ -73,6 +81,8 @@ Public Class WindowsTests
         Serve("www.icon.example", "favicon.ico", icon.ToArray())
         Serve("www.icon.example", "img/favicon.ico", icon.ToArray())
         Serve("www.icon.example", "index.html", Text.Encoding.UTF8.GetBytes("<html><head>" & vbLf & "<link rel='shortcut icon' href='http://www.icon.example/img/favicon.ico'>" & vbLf & "</head></html>"))
+        Serve("www.icon.example", "root/favicon2.ico", icon.ToArray())
+        Serve("www.icon.example", "root/index.html", Text.Encoding.UTF8.GetBytes("<link rel=""icon"" href=""/root/favicon2.ico"">"))
         Stage.Start()
         OnUI(Sub()
                  Dim w = Forms().网站图标提取
@@ -84,6 +94,12 @@ Public Class WindowsTests
                  Click(w.Button5)
                  Assert.Equal("提取成功", w.TextBox1.Text)
                  Assert.True(File.Exists(Path.Combine(Init, "favicon", "favicon.ico")))
+                 w.TextBox1.Text = "http://www.icon.example/root/index.html"
+                 Click(w.Button5)
+                 Assert.Equal(icon.ToArray(), File.ReadAllBytes(Path.Combine(Init, "favicon", "favicon2.ico")))
+                 w.TextBox1.Text = "http://www.icon.example/none.html"
+                 Click(w.Button5)
+                 Assert.Equal("这网站太牛了，设鬼也无能为力", w.TextBox1.Text)
                  w.Close()
              End Sub)
     End Sub
@@ -91,7 +107,9 @@ Public Class WindowsTests
     <Fact>
     Public Sub LoginDownloadsFavouritesAndNotesAndAnEmptyNameKeepsTheDialog()
         Serve("www.notes-host.example", "dateUs/小张.txt", Text.Encoding.UTF8.GetBytes("[fav]" & vbCrLf & "netname1=小张的站" & vbCrLf))
-        For Each day In {"Mon", "Tues", "Wedn", "Thur", "Fri", "Sat", "Sun"}
+        Directory.CreateDirectory(Path.Combine(Init, "小张"))
+        File.WriteAllText(Path.Combine(Init, "小张", "Mon.xaml"), "本机的周一")
+        For Each day In {"Tues", "Wedn", "Thur", "Fri", "Sat", "Sun"}
             Serve("www.notes-host.example", "sgNotesBac/小张" & day & ".xaml", Text.Encoding.UTF8.GetBytes(day))
         Next
         Dim f = Stage.Form1()
@@ -112,6 +130,7 @@ Public Class WindowsTests
         Assert.Equal("小张", f.登陆同步.Text)
         Assert.Contains("netname1=小张的站", File.ReadAllText(Path.Combine(Init, "fav.txt")))
         Assert.Equal("Fri", File.ReadAllText(Path.Combine(Init, "小张", "Fri.xaml")))
+        Assert.Equal("本机的周一", File.ReadAllText(Path.Combine(Init, "小张", "Mon.xaml")))
         OnUI(Sub()
                  Dim dialog = Forms().login
                  dialog.Show()
