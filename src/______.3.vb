@@ -119,7 +119,8 @@ Public Class 网站图标提取
     Private Function 图标文件名(ByVal 地址 As String) As String
         Try
             Dim 目录 As String = System.IO.Path.GetFullPath(path & "\设鬼初始化\favicon\")
-            Dim 文件名 As String = System.IO.Path.GetFileName(GetFileName(地址))
+            ' The query, as in "favicon.ico?v=2", is no part of the saved name.
+            Dim 文件名 As String = System.IO.Path.GetFileName(GetFileName(Split(地址, "?")(0)))
             If String.IsNullOrEmpty(文件名) Then Return ""
             Dim 全路径 As String = System.IO.Path.GetFullPath(目录 & 文件名)
             If Not 全路径.StartsWith(目录, StringComparison.OrdinalIgnoreCase) OrElse 全路径.Length <= 目录.Length Then Return ""

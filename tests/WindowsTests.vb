@@ -83,6 +83,8 @@ Public Class WindowsTests
         Serve("www.icon.example", "index.html", Text.Encoding.UTF8.GetBytes("<html><head>" & vbLf & "<link rel='shortcut icon' href='http://www.icon.example/img/favicon.ico'>" & vbLf & "</head></html>"))
         Serve("www.icon.example", "root/favicon2.ico", icon.ToArray())
         Serve("www.icon.example", "root/index.html", Text.Encoding.UTF8.GetBytes("<link rel=""icon"" href=""/root/favicon2.ico"">"))
+        Serve("www.icon.example", "root/favicon3.ico", icon.ToArray())
+        Serve("www.icon.example", "root/v.html", Text.Encoding.UTF8.GetBytes("<link rel=""icon"" href=""favicon3.ico?v=2"">"))
         Stage.Start()
         OnUI(Sub()
                  Dim w = Forms().网站图标提取
@@ -97,6 +99,9 @@ Public Class WindowsTests
                  w.TextBox1.Text = "http://www.icon.example/root/index.html"
                  Click(w.Button5)
                  Assert.Equal(icon.ToArray(), File.ReadAllBytes(Path.Combine(Init, "favicon", "favicon2.ico")))
+                 w.TextBox1.Text = "http://www.icon.example/root/v.html"
+                 Click(w.Button5)
+                 Assert.Equal(icon.ToArray(), File.ReadAllBytes(Path.Combine(Init, "favicon", "favicon3.ico")))
                  w.TextBox1.Text = "http://www.icon.example/none.html"
                  Click(w.Button5)
                  Assert.Equal("这网站太牛了，设鬼也无能为力", w.TextBox1.Text)
