@@ -40,11 +40,11 @@ Public Class login
         p.Dispose()
     End Sub
 
-    Private Sub Frm1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, Panel1.MouseDown
+    Private Sub login_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, Panel1.MouseDown
         c = e.X
         d = e.Y
     End Sub
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, Panel1.MouseMove
+    Private Sub login_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, Panel1.MouseMove
         If c = e.X And d = e.Y Then Exit Sub
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Me.Left = Me.Left + e.X - c

@@ -60,11 +60,11 @@ Public Class 有事问设鬼窗口
     ''' this point. For example, a press at (10, 5) followed by a move at (14, 5) shifts the form 4
     ''' pixels right.
     ''' </summary>
-    Private Sub Frm1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, Panel1.MouseDown
+    Private Sub 有事问设鬼窗口_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, Panel1.MouseDown
         c = e.X
         d = e.Y
     End Sub
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, Panel1.MouseMove
+    Private Sub 有事问设鬼窗口_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, Panel1.MouseMove
         ' A move that reports the grab point itself gives a zero offset, so it is skipped.
         If c = e.X And d = e.Y Then Exit Sub
         If e.Button = Windows.Forms.MouseButtons.Left Then

@@ -8,11 +8,11 @@ Public Class 网站图标提取
     Private Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
     Dim path As String = System.Windows.Forms.Application.StartupPath
     Public l As Integer, t As Integer, c As Integer, d As Integer
-    Private Sub Frm1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, Panel1.MouseDown, Label3.MouseDown, Label1.MouseDown
+    Private Sub 网站图标提取_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, Panel1.MouseDown, Label3.MouseDown, Label1.MouseDown
         c = e.X  '获取点下时的位置
         d = e.Y
     End Sub
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, Panel1.MouseMove, Label3.MouseMove, Label1.MouseMove
+    Private Sub 网站图标提取_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, Panel1.MouseMove, Label3.MouseMove, Label1.MouseMove
         ' c and d hold the cursor offset from mouse-down. Adding the movement delta keeps that
         ' point under the cursor, and only the left button drags.
         If c = e.X And d = e.Y Then
@@ -89,7 +89,7 @@ Public Class 网站图标提取
     ''' <summary>
     ''' Middle-click on the form, Label1 or Panel1 closes the window, as the title text says.
     ''' </summary>
-    Private Sub form1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick, Label1.MouseClick, Panel1.MouseClick
+    Private Sub 网站图标提取_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick, Label1.MouseClick, Panel1.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Middle Then
             Me.Close()
         End If

@@ -61,7 +61,7 @@ Public Class 自定义网址
     End Function
 
 
-    Private Sub Frm1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, Panel2.MouseDown, Label4.MouseDown
+    Private Sub 自定义网址_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, Panel2.MouseDown, Label4.MouseDown
         ' The press point is in the coordinates of whichever control was pressed: the form, Panel2
         ' or Label4. The pressed control keeps receiving mouse events until release, so MouseMove
         ' reads the same control's coordinates.
@@ -69,7 +69,7 @@ Public Class 自定义网址
         d = e.Y
     End Sub
 
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseMove, Me.MouseMove, Label4.MouseMove
+    Private Sub 自定义网址_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseMove, Me.MouseMove, Label4.MouseMove
         ' Once the form has moved, the cursor sits at the press point within the control again, so
         ' a move reporting that point needs no work.
         If c = e.X And d = e.Y Then
