@@ -35,20 +35,17 @@ Public Class star
         WriteINI = WritePrivateProfileString(Section, AppName, lpDefault, FileName)
     End Function
 
-    Dim x As New WebClient
-    Dim chekfontgo As New Thread(AddressOf chekfont)
-    Private Sub chekfont()
-        Dim xx As New WebClient
-        Dim inipath, sgfontini, ini1fontini As String
-        Dim TTfont As String
-        inipath = appath & "\设鬼初始化\sn.ini"
-        sgfontini = GetINI("sn", "fontno", "", inipath)
-        ini1fontini = GetINI("shegui", "fontno", "", setinipath)
+    Dim fileClient As New WebClient
+    Dim checkfontgo As New Thread(AddressOf checkfont)
+    Private Sub checkfont()
+        Dim fontClient As New WebClient
+        Dim serverFontNo, localFontNo As String
+        serverFontNo = GetINI("sn", "fontno", "", snpath)
+        localFontNo = GetINI("shegui", "fontno", "", setinipath)
         If My.Computer.FileSystem.FileExists(appath & "\设鬼初始化\sgFont.ttf") = True Then
-            If sgfontini <> ini1fontini Then
-                TTfont = "http://files.example/sgsearch/sgFont.ttf"
-                xx.DownloadFile(TTfont, appath & "\设鬼初始化\sgFont.ttf")
-                WriteINI("shegui", "fontno", sgfontini, setinipath)
+            If serverFontNo <> localFontNo Then
+                fontClient.DownloadFile("http://files.example/sgsearch/sgFont.ttf", appath & "\设鬼初始化\sgFont.ttf")
+                WriteINI("shegui", "fontno", serverFontNo, setinipath)
             End If
         End If
     End Sub
@@ -56,59 +53,54 @@ Public Class star
     Private Sub DownLoadFiles()
         On Error Resume Next
 
-        Dim sgfontini, ini1fontini As String
-        Dim TTfont As String
+        Dim serverFontNo, localFontNo As String
         If My.Computer.FileSystem.DirectoryExists(appath & "\设鬼搜索初始化\") = True Then
             Rename(appath & "\设鬼搜索初始化\", appath & "\设鬼初始化\")
             MsgBox("设鬼搜索升级后，需对原初始化文件夹进行更名，对用户数据不会造成影响。")
             If My.Computer.FileSystem.FileExists(appath & "\设鬼初始化\shegui.ini") = True Then
             Else
-                x.DownloadFile("http://files.example/sgsearch/shegui.ini", appath & "\设鬼初始化\shegui.ini")
+                fileClient.DownloadFile("http://files.example/sgsearch/shegui.ini", appath & "\设鬼初始化\shegui.ini")
             End If
         Else
             If My.Computer.FileSystem.DirectoryExists(appath & "\设鬼初始化\") = True Then
             Else
                 IO.Directory.CreateDirectory(appath & "\设鬼初始化\")
                 MsgBox("首次使用设鬼搜索，需完成初始化配置，" & vbCrLf & "将在当前位置生成 ""设鬼初始化"" 文件夹")
-                x.DownloadFile("http://files.example/sgsearch/shegui.ini", appath & "\设鬼初始化\shegui.ini")
+                fileClient.DownloadFile("http://files.example/sgsearch/shegui.ini", appath & "\设鬼初始化\shegui.ini")
             End If
         End If
 
-        Dim a = "http://files.example/sgsearch/searchSN.ini"
-        x.DownloadFile(a, appath & "\设鬼初始化\sn.ini")
+        fileClient.DownloadFile("http://files.example/sgsearch/searchSN.ini", appath & "\设鬼初始化\sn.ini")
         If My.Computer.FileSystem.FileExists(appath & "\设鬼初始化\sn.ini") = True Then
-            sgfontini = GetINI("sn", "fontno", "", snpath)
-            ini1fontini = GetINI("shegui", "fontno", "", setinipath)
+            serverFontNo = GetINI("sn", "fontno", "", snpath)
+            localFontNo = GetINI("shegui", "fontno", "", setinipath)
             If My.Computer.FileSystem.FileExists(appath & "\设鬼初始化\sgFont.ttf") = True Then
-                chekfontgo.Start()
+                checkfontgo.Start()
             Else
                 If My.Computer.FileSystem.DirectoryExists(appath & "\设鬼初始化\") = True Then
                 Else
                     IO.Directory.CreateDirectory(appath & "\设鬼初始化\")
                 End If
-                TTfont = "http://files.example/sgsearch/sgFont.ttf"
-                x.DownloadFile(TTfont, appath & "\设鬼初始化\sgFont.ttf")
-                WriteINI("shegui", "fontno", sgfontini, setinipath)
+                fileClient.DownloadFile("http://files.example/sgsearch/sgFont.ttf", appath & "\设鬼初始化\sgFont.ttf")
+                WriteINI("shegui", "fontno", serverFontNo, setinipath)
             End If
         End If
         If My.Computer.FileSystem.FileExists(appath & "\设鬼初始化\设鬼升级组件.exe") = True Then
-            Dim snupdateini, shegui1ini As String
-            snupdateini = GetINI("sn", "updateNo", "", snpath)
-            shegui1ini = GetINI("shegui", "updateNo", "", setinipath)
-            If snupdateini <> shegui1ini Then
-                Dim sheguiup = "http://files.example/sgsearch/设鬼升级组件.exe"
-                x.DownloadFile(sheguiup, appath & "\设鬼初始化\设鬼升级组件.exe")
-                WriteINI("shegui", "updateNo", snupdateini, setinipath)
+            Dim serverUpdateNo, localUpdateNo As String
+            serverUpdateNo = GetINI("sn", "updateNo", "", snpath)
+            localUpdateNo = GetINI("shegui", "updateNo", "", setinipath)
+            If serverUpdateNo <> localUpdateNo Then
+                fileClient.DownloadFile("http://files.example/sgsearch/设鬼升级组件.exe", appath & "\设鬼初始化\设鬼升级组件.exe")
+                WriteINI("shegui", "updateNo", serverUpdateNo, setinipath)
             End If
         Else
-            Dim sheguiup = "http://files.example/sgsearch/设鬼升级组件.exe"
-            x.DownloadFile(sheguiup, appath & "\设鬼初始化\设鬼升级组件.exe")
+            fileClient.DownloadFile("http://files.example/sgsearch/设鬼升级组件.exe", appath & "\设鬼初始化\设鬼升级组件.exe")
         End If
         myWebClient.DownloadFileAsync(New Uri("http://files.example/sgsearch/bg.jpg"), appath & "\设鬼初始化\bg.jpg")
     End Sub
 
     Private Sub star_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        chekfontgo.Abort()
+        checkfontgo.Abort()
         If My.Computer.FileSystem.FileExists(appath & "\设鬼初始化\FontViewOK.exe") = True Then
             Try
                 File.Delete(appath & "\设鬼初始化\FontViewOK.exe")
