@@ -13,15 +13,13 @@ Public Class 开机启动选择
 
     Public Function GetINI(ByVal Section As String, ByVal AppName As String, ByVal lpDefault As String, ByVal FileName As String) As String
         Dim lpReturnedString As String
-        Dim Sname As String
         ' LSet pads to 256 spaces to give the API a writable buffer, and that length is passed as
         ' its size, so longer values are cut off.
         lpReturnedString = LSet(lpReturnedString, 256)
         GetPrivateProfileString(Section, AppName, lpDefault, lpReturnedString, Len(lpReturnedString), FileName)
         ' The API writes the value followed by a NUL into the 256-space buffer, so everything from
         ' the first NUL on is dropped. For example, "true" comes back as the first 4 characters.
-        Sname = Strings.Left(lpReturnedString, InStr(lpReturnedString, Chr(0)) - 1)
-        Return Sname
+        Return Strings.Left(lpReturnedString, InStr(lpReturnedString, Chr(0)) - 1)
     End Function
     Public Function WriteINI(ByVal Section As String, ByVal AppName As String, ByVal lpDefault As String, ByVal FileName As String) As Long
         WriteINI = WritePrivateProfileString(Section, AppName, lpDefault, FileName)
@@ -30,10 +28,10 @@ Public Class 开机启动选择
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Button33.Enabled = False
-        Dim pows = GetINI("shegui", "power", "", setinipath)
+        Dim power = GetINI("shegui", "power", "", setinipath)
         ' Option Compare Text makes this test ignore case, so "TRUE" in the file also counts as
         ' on.
-        If pows = "true" Then
+        If power = "true" Then
             CheckBox1.CheckState = CheckState.Checked
         Else
             CheckBox1.CheckState = CheckState.Unchecked
@@ -44,7 +42,6 @@ Public Class 开机启动选择
     Private Sub Button33_Click(sender As Object, e As EventArgs) Handles Button33.Click
         Dim appPath As String = Application.ExecutablePath
         Dim appName As String = My.Computer.FileSystem.GetName(appPath)
-        Dim sslcs As String
 
         If CheckBox1.CheckState = CheckState.Checked Then
             MsgBox("程序将设置开机启动，若是首次设置，防御软件会弹出提示窗口," & vbCrLf & "请选择 ""允许程序所有操作 ""即可。")
@@ -52,8 +49,7 @@ Public Class 开机启动选择
             ' entry up by that same name.
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Run", appName, appPath)
             MsgBox("恭喜！开机启动设置成功")
-            sslcs = "true"
-            WriteINI("shegui", "power", sslcs, setinipath)
+            WriteINI("shegui", "power", "true", setinipath)
             Form1.开机启动设置MenuItem1.Text = "开机启动设置(开)"
             Me.Close()
         Else
@@ -63,8 +59,7 @@ Public Class 开机启动选择
                 run.DeleteValue(appName, False)
             End Using
             MsgBox("已成功取消自启!")
-            sslcs = "false"
-            WriteINI("shegui", "power", sslcs, setinipath)
+            WriteINI("shegui", "power", "false", setinipath)
             Form1.开机启动设置MenuItem1.Text = "开机启动设置(关)"
             Me.Close()
         End If
@@ -72,8 +67,8 @@ Public Class 开机启动选择
 
     Private Sub 开机启动选择_Load(sender As Object, e As EventArgs) Handles Me.Load
 
-        Dim pows = GetINI("shegui", "power", "", setinipath)
-        If pows = "true" Then
+        Dim power = GetINI("shegui", "power", "", setinipath)
+        If power = "true" Then
             CheckBox1.CheckState = CheckState.Checked
             ' The hidden Label3 keeps the state loaded from the file as a baseline. OK is enabled
             ' only while the checkbox differs from it.
@@ -83,13 +78,13 @@ Public Class 开机启动选择
             Label3.Text = "false"
         End If
 
-        Dim bsd As String
+        Dim checkedState As String
         If CheckBox1.CheckState = CheckState.Checked Then
-            bsd = "true"
+            checkedState = "true"
         Else
-            bsd = "false"
+            checkedState = "false"
         End If
-        If bsd = Label3.Text Then
+        If checkedState = Label3.Text Then
             Button33.Enabled = False
         Else
             Button33.Enabled = True
@@ -99,13 +94,13 @@ Public Class 开机启动选择
 
     Private Sub CheckBox1_CheckStateChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckStateChanged
 
-        Dim bsd As String
+        Dim checkedState As String
         If CheckBox1.CheckState = CheckState.Checked Then
-            bsd = "true"
+            checkedState = "true"
         Else
-            bsd = "false"
+            checkedState = "false"
         End If
-        If bsd = Label3.Text Then
+        If checkedState = Label3.Text Then
             Button33.Enabled = False
         Else
             Button33.Enabled = True
