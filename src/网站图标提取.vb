@@ -31,26 +31,26 @@ Public Class 网站图标提取
         If Button6.BackgroundImage IsNot Nothing Then Button6.BackgroundImage.Dispose()
         Button6.BackgroundImage = Nothing
         On Error Resume Next
-        Dim DIY_ico As String
+        Dim faviconUrl As String
         Dim wc As New Net.WebClient
-        Dim www As String
-        www = TextBox1.Text
+        Dim pageUrl As String
+        pageUrl = TextBox1.Text
         Dim 前缀 As String
-        前缀 = Split(www, "//")(0)
+        前缀 = Split(pageUrl, "//")(0)
         Dim 域名 As String
-        域名 = Split(www, "//")(1)
+        域名 = Split(pageUrl, "//")(1)
         Dim 域名分区 As String
         域名分区 = Split(域名, "/")(0)
         Dim 底层 As String
         底层 = 前缀 & "//" & 域名分区
-        DIY_ico = 底层 & "/favicon.ico"
+        faviconUrl = 底层 & "/favicon.ico"
         ' When no network is up nothing is downloaded, and the preview stays empty because it was
         ' cleared above.
         If My.Computer.Network.IsAvailable = True Then
             If My.Computer.FileSystem.DirectoryExists(path & "\设鬼初始化\favicon\") Then
                 ' The saved file is named after the host, for example "a.com.ico", so fetching the
                 ' same site again writes to the same file.
-                wc.DownloadFile(DIY_ico, path & "\设鬼初始化\favicon\" & 域名分区 & ".ico")
+                wc.DownloadFile(faviconUrl, path & "\设鬼初始化\favicon\" & 域名分区 & ".ico")
                 If My.Computer.FileSystem.FileExists(path & "\设鬼初始化\favicon\" & 域名分区 & ".ico") Then
                     ' Image.FromFile keeps the file open for as long as the image is alive.
                     Button6.BackgroundImage = Image.FromFile(path & "\设鬼初始化\favicon\" & 域名分区 & ".ico")
@@ -61,7 +61,7 @@ Public Class 网站图标提取
                 End If
             Else
                 System.IO.Directory.CreateDirectory(path & "\设鬼初始化\favicon\")
-                wc.DownloadFile(DIY_ico, path & "\设鬼初始化\favicon\" & 域名分区 & ".ico")
+                wc.DownloadFile(faviconUrl, path & "\设鬼初始化\favicon\" & 域名分区 & ".ico")
                 If My.Computer.FileSystem.FileExists(path & "\设鬼初始化\favicon\" & 域名分区 & ".ico") Then
                     '执行刷新
                     Button6.BackgroundImage = Image.FromFile(path & "\设鬼初始化\favicon\" & 域名分区 & ".ico")
@@ -108,12 +108,12 @@ Public Class 网站图标提取
     End Sub
     Public Function GetFileName(ByVal FilePathFileName As String) As String     'FileName为包含路径的文件名
         On Error Resume Next
-        Dim IndexI As Integer
-        Dim IndexB As Integer
+        Dim totalLength As Integer
+        Dim lastSlash As Integer
 
-        IndexI = Len(FilePathFileName)
-        IndexB = InStrRev(FilePathFileName, "/")   '将"/"改为"\"可以获取文件路径
-        GetFileName = Mid(FilePathFileName, IndexB + 1, IndexI) '获取文件名
+        totalLength = Len(FilePathFileName)
+        lastSlash = InStrRev(FilePathFileName, "/")   '将"/"改为"\"可以获取文件路径
+        GetFileName = Mid(FilePathFileName, lastSlash + 1, totalLength) '获取文件名
 
     End Function
     Private Function 图标文件名(ByVal 地址 As String) As String
@@ -133,51 +133,49 @@ Public Class 网站图标提取
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         If Button6.BackgroundImage IsNot Nothing Then Button6.BackgroundImage.Dispose()
         Button6.BackgroundImage = Nothing
-        Dim hh2h As New Net.WebClient
-        Dim hh2 As String
-        hh2 = TextBox1.Text
+        Dim pageClient As New Net.WebClient
+        Dim pageUrl As String
+        pageUrl = TextBox1.Text
         ' A page that can't be opened or read goes to 打不开, which lets go of the reader and shows
         ' the failure. The page is always decoded as UTF-8.
         On Error GoTo 打不开
-        Dim hh1 As New System.IO.StreamReader(hh2h.OpenRead(hh2), System.Text.Encoding.UTF8)
-        Dim byj As String
-        byj = hh1.ReadToEnd()
-        RichTextBox1.Text = byj
-        hh1.Close()
+        Dim pageReader As New System.IO.StreamReader(pageClient.OpenRead(pageUrl), System.Text.Encoding.UTF8)
+        Dim pageSource As String
+        pageSource = pageReader.ReadToEnd()
+        RichTextBox1.Text = pageSource
+        pageReader.Close()
 
         Dim wc As New Net.WebClient
-        Dim h2 As String
-        h2 = RichTextBox1.Text
         ' Every source line containing "favicon" is tried in turn. A later match replaces the
         ' preview and TextBox1 text of an earlier one.
         Dim 源码数量 As Integer = RichTextBox1.Lines.Count '获取源代码行数
-        Dim ij As Integer
-        ij = 0
-        Dim ird As String
-        Dim ic As String
-        While ij <= 源码数量 - 1
-            ird = RichTextBox1.Lines(ij)
+        Dim lineIndex As Integer
+        lineIndex = 0
+        Dim sourceLine As String
+        Dim iconUrl As String
+        While lineIndex <= 源码数量 - 1
+            sourceLine = RichTextBox1.Lines(lineIndex)
             ' Option Compare Text makes InStr and the "=" checks below case-insensitive, so
             ' "FAVICON" and "HREF=" also match.
-            If InStr(ird, "favicon") Then
+            If InStr(sourceLine, "favicon") Then
                 On Error Resume Next
-                ic = Mid(ird, InStr(ird, "href="))
-                If ic.Substring(0, 6) = "href=""" Then
-                    ic = Split(ird, "href=""")(1)
-                    ic = Split(ic, """")(0)
+                iconUrl = Mid(sourceLine, InStr(sourceLine, "href="))
+                If iconUrl.Substring(0, 6) = "href=""" Then
+                    iconUrl = Split(sourceLine, "href=""")(1)
+                    iconUrl = Split(iconUrl, """")(0)
                 Else
-                    If ic.Substring(0, 6) = "href='" Then
-                        ic = Split(ird, "href='")(1)
-                        ic = Split(ic, "'")(0)
+                    If iconUrl.Substring(0, 6) = "href='" Then
+                        iconUrl = Split(sourceLine, "href='")(1)
+                        iconUrl = Split(iconUrl, "'")(0)
                     Else
                     End If
                 End If
-                If ic.Substring(0, 4) = "http" Then
+                If iconUrl.Substring(0, 4) = "http" Then
                     If My.Computer.FileSystem.DirectoryExists(path & "\设鬼初始化\favicon\") Then
-                        wc.DownloadFile(ic, path & "\设鬼初始化\favicon\" & 图标文件名(ic))
-                        If My.Computer.FileSystem.FileExists(path & "\设鬼初始化\favicon\" & 图标文件名(ic)) Then
+                        wc.DownloadFile(iconUrl, path & "\设鬼初始化\favicon\" & 图标文件名(iconUrl))
+                        If My.Computer.FileSystem.FileExists(path & "\设鬼初始化\favicon\" & 图标文件名(iconUrl)) Then
                             TextBox1.Text = "提取成功"
-                            Button6.BackgroundImage = Image.FromFile(path & "\设鬼初始化\favicon\" & 图标文件名(ic))
+                            Button6.BackgroundImage = Image.FromFile(path & "\设鬼初始化\favicon\" & 图标文件名(iconUrl))
                             Button6.Text = ""
                         Else
                             TextBox1.Text = "这网站太牛了，设鬼也无能为力"
@@ -186,11 +184,11 @@ Public Class 网站图标提取
                         End If
                     Else
                         System.IO.Directory.CreateDirectory(path & "\设鬼初始化\favicon\")
-                        wc.DownloadFile(ic, path & "\设鬼初始化\favicon\" & 图标文件名(ic))
-                        If My.Computer.FileSystem.FileExists(path & "\设鬼初始化\favicon\" & 图标文件名(ic)) Then
+                        wc.DownloadFile(iconUrl, path & "\设鬼初始化\favicon\" & 图标文件名(iconUrl))
+                        If My.Computer.FileSystem.FileExists(path & "\设鬼初始化\favicon\" & 图标文件名(iconUrl)) Then
                             '执行刷新
                             TextBox1.Text = "提取成功"
-                            Button6.BackgroundImage = Image.FromFile(path & "\设鬼初始化\favicon\" & 图标文件名(ic))
+                            Button6.BackgroundImage = Image.FromFile(path & "\设鬼初始化\favicon\" & 图标文件名(iconUrl))
                             Button6.Text = ""
                         Else
                             TextBox1.Text = "这网站太牛了，设鬼也无能为力"
@@ -200,10 +198,10 @@ Public Class 网站图标提取
                     End If
                 Else
                     If My.Computer.FileSystem.DirectoryExists(path & "\设鬼初始化\favicon\") Then
-                        wc.DownloadFile(New Uri(New Uri(hh2), ic).AbsoluteUri, path & "\设鬼初始化\favicon\" & 图标文件名(ic))
-                        If My.Computer.FileSystem.FileExists(path & "\设鬼初始化\favicon\" & 图标文件名(ic)) Then
+                        wc.DownloadFile(New Uri(New Uri(pageUrl), iconUrl).AbsoluteUri, path & "\设鬼初始化\favicon\" & 图标文件名(iconUrl))
+                        If My.Computer.FileSystem.FileExists(path & "\设鬼初始化\favicon\" & 图标文件名(iconUrl)) Then
                             TextBox1.Text = "提取成功"
-                            Button6.BackgroundImage = Image.FromFile(path & "\设鬼初始化\favicon\" & 图标文件名(ic))
+                            Button6.BackgroundImage = Image.FromFile(path & "\设鬼初始化\favicon\" & 图标文件名(iconUrl))
                             Button6.Text = ""
                         Else
                             TextBox1.Text = "这网站太牛了，设鬼也无能为力"
@@ -212,11 +210,11 @@ Public Class 网站图标提取
                         End If
                     Else
                         System.IO.Directory.CreateDirectory(path & "\设鬼初始化\favicon\")
-                        wc.DownloadFile(New Uri(New Uri(hh2), ic).AbsoluteUri, path & "\设鬼初始化\favicon\" & 图标文件名(ic))
-                        If My.Computer.FileSystem.FileExists(path & "\设鬼初始化\favicon\" & 图标文件名(ic)) Then
+                        wc.DownloadFile(New Uri(New Uri(pageUrl), iconUrl).AbsoluteUri, path & "\设鬼初始化\favicon\" & 图标文件名(iconUrl))
+                        If My.Computer.FileSystem.FileExists(path & "\设鬼初始化\favicon\" & 图标文件名(iconUrl)) Then
                             '执行刷新
                             TextBox1.Text = "提取成功"
-                            Button6.BackgroundImage = Image.FromFile(path & "\设鬼初始化\favicon\" & 图标文件名(ic))
+                            Button6.BackgroundImage = Image.FromFile(path & "\设鬼初始化\favicon\" & 图标文件名(iconUrl))
                             Button6.Text = ""
                         Else
                             TextBox1.Text = "这网站太牛了，设鬼也无能为力"
@@ -226,11 +224,11 @@ Public Class 网站图标提取
                     End If
                 End If
             End If
-            ij = ij + 1     '当需要进行循环的语句执行完毕后，一定不要忘了将循环变量加1。
+            lineIndex = lineIndex + 1     '当需要进行循环的语句执行完毕后，一定不要忘了将循环变量加1。
         End While
         Exit Sub
 打不开:
-        If hh1 IsNot Nothing Then hh1.Close()
+        If pageReader IsNot Nothing Then pageReader.Close()
         TextBox1.Text = "这网站太牛了，设鬼也无能为力"
         Button6.Text = "XX"
     End Sub
