@@ -47,10 +47,10 @@ Public Class 自定义网址
         ' Chr(0). Values longer than 255 characters come back cut. A missing key or file returns
         ' lpDefault. Example: a stored "abc" fills "abc" & Chr(0) & spaces, InStr gives 4, and
         ' Left keeps 3 characters.
-        Dim temppath As String
-        temppath = LSet(temppath, 256)
-        GetPrivateProfileString(Section, AppName, lpDefault, temppath, Len(temppath), FileName)
-        Return Strings.Left(temppath, InStr(temppath, Chr(0)) - 1)
+        Dim buffer As String
+        buffer = LSet(buffer, 256)
+        GetPrivateProfileString(Section, AppName, lpDefault, buffer, Len(buffer), FileName)
+        Return Strings.Left(buffer, InStr(buffer, Chr(0)) - 1)
     End Function
 
     '写ini
@@ -664,40 +664,37 @@ Public Class 自定义网址
     ''' </summary>
     Private Sub paste1_Click(sender As Object, e As EventArgs) Handles paste9.Click, paste8.Click, paste7.Click, paste6.Click, paste5.Click, paste4.Click, paste3.Click, paste2.Click, paste19.Click, paste18.Click, paste17.Click, paste16.Click, paste15.Click, paste14.Click, paste13.Click, paste12.Click, paste11.Click, paste10.Click, paste20.Click, paste1.Click
         Dim wurl As String = My.Computer.Clipboard.GetText
-        Dim wname, webcode As String
-        Dim ty As Button
-        Dim HttpReq As WebClient = New WebClient()
-        Dim IpToWeb As WebClient = New WebClient()
+        Dim wname As String
+        Dim isUtf8 As Boolean
+        Dim pasteButton As Button
+        Dim titleClient As WebClient = New WebClient()
+        Dim charsetClient As WebClient = New WebClient()
 
-        Dim body1 As String
+        Dim page As String
 
         Try
             ' If the clipboard text is not something WebClient can fetch, or the download fails,
             ' the Catch shows a message and the boxes stay unchanged.
-            body1 = IpToWeb.DownloadString(wurl)
-            ' A page without "charset=" yields a one-element array, so array1(1) throws and the
+            page = charsetClient.DownloadString(wurl)
+            ' A page without "charset=" yields a one-element array, so charsetParts(1) throws and the
             ' Catch handles it. This split ignores case. Fewer than 8 characters after "charset="
             ' makes Substring throw into the same Catch.
-            Dim array1 As String() = Split(body1, "charset=", , CompareMethod.Text)
-            Dim bjt1 As String = (array1(1).Substring(0, 8))
-            ' InStr returns a position, or 0 when absent. Or-ing the two results and passing them
-            ' through CBool gives True if either search succeeds, and CStr turns that into "True"
-            ' or "False". Example: "UTF-8" followed by three more characters gives 1, so "True".
-            ' "gb2312" followed by two more gives 0, so "False".
-            webcode = CStr(CBool(InStr(bjt1, "utf-8", CompareMethod.Text) Or InStr(bjt1, "UTF-8", CompareMethod.Text)))
+            Dim charsetParts As String() = Split(page, "charset=", , CompareMethod.Text)
+            Dim charset As String = charsetParts(1).Substring(0, 8)
+            ' InStr ignores case here, so "UTF-8" counts as well.
+            isUtf8 = InStr(charset, "utf-8", CompareMethod.Text) > 0
         Catch exp As Exception
             MsgBox("无法获取该网址标题，请手动输入。")
             Exit Sub
         End Try
 
 
-        ' Any result other than "True" decodes the page with Encoding.Default, the system ANSI
-        ' code page.
+        ' Any other charset decodes the page with Encoding.Default, the system ANSI code page.
         Try
-            If webcode = "True" Then
+            If isUtf8 Then
                 ' A second request for the same URL. If it or the title split below fails, the
                 ' same message shows and the boxes stay unchanged.
-                Dim readerutf8 As StreamReader = New StreamReader(HttpReq.OpenRead(wurl), System.Text.Encoding.UTF8)
+                Dim readerutf8 As StreamReader = New StreamReader(titleClient.OpenRead(wurl), System.Text.Encoding.UTF8)
                 Dim result As String = readerutf8.ReadToEnd
                 ' Takes the text between the first "<title>" and the next "</title>". For example,
                 ' "<title>Home</title>" gives "Home". Option Compare Text makes Split ignore case.
@@ -706,118 +703,118 @@ Public Class 自定义网址
                 wname = Split(wname, "</title>")(0)
                 readerutf8.Close()
             Else
-                Dim readerutf9 As StreamReader = New StreamReader(HttpReq.OpenRead(wurl), System.Text.Encoding.Default)
-                Dim result As String = readerutf9.ReadToEnd
+                Dim readerDefault As StreamReader = New StreamReader(titleClient.OpenRead(wurl), System.Text.Encoding.Default)
+                Dim result As String = readerDefault.ReadToEnd
                 ' Same title extraction as the UTF-8 branch, on text decoded with the ANSI code page.
                 wname = Split(result, "<title>")(1)
                 wname = Split(wname, "</title>")(0)
-                readerutf9.Close()
+                readerDefault.Close()
             End If
         Catch exp As Exception
             MsgBox("无法获取该网址标题，请手动输入。")
             Exit Sub
         End Try
         ' Only the paste buttons are wired to this handler, so sender is always a Button.
-        ty = sender
+        pasteButton = sender
 
-        If ty.Name = "paste1" Then
+        If pasteButton.Name = "paste1" Then
 
             ' The clipboard is read again rather than reusing wurl. The address stored is whatever
             ' the clipboard holds at this moment.
             webadd1.Text = My.Computer.Clipboard.GetText
             webname1.Text = wname
 
-        ElseIf ty.Name = "paste2" Then
+        ElseIf pasteButton.Name = "paste2" Then
 
             webadd2.Text = My.Computer.Clipboard.GetText
             webname2.Text = wname
 
-        ElseIf ty.Name = "paste3" Then
+        ElseIf pasteButton.Name = "paste3" Then
 
             webadd3.Text = My.Computer.Clipboard.GetText
             webname3.Text = wname
 
-        ElseIf ty.Name = "paste4" Then
+        ElseIf pasteButton.Name = "paste4" Then
 
             webadd4.Text = My.Computer.Clipboard.GetText
             webname4.Text = wname
 
-        ElseIf ty.Name = "paste5" Then
+        ElseIf pasteButton.Name = "paste5" Then
 
             webadd5.Text = My.Computer.Clipboard.GetText
             webname5.Text = wname
 
-        ElseIf ty.Name = "paste6" Then
+        ElseIf pasteButton.Name = "paste6" Then
 
             webadd6.Text = My.Computer.Clipboard.GetText
             webname6.Text = wname
 
-        ElseIf ty.Name = "paste7" Then
+        ElseIf pasteButton.Name = "paste7" Then
 
             webadd7.Text = My.Computer.Clipboard.GetText
             webname7.Text = wname
 
-        ElseIf ty.Name = "paste8" Then
+        ElseIf pasteButton.Name = "paste8" Then
 
             webadd8.Text = My.Computer.Clipboard.GetText
             webname8.Text = wname
 
-        ElseIf ty.Name = "paste9" Then
+        ElseIf pasteButton.Name = "paste9" Then
 
             webadd9.Text = My.Computer.Clipboard.GetText
             webname9.Text = wname
 
-        ElseIf ty.Name = "paste10" Then
+        ElseIf pasteButton.Name = "paste10" Then
 
             webadd10.Text = My.Computer.Clipboard.GetText
             webname10.Text = wname
 
-        ElseIf ty.Name = "paste11" Then
+        ElseIf pasteButton.Name = "paste11" Then
 
             webadd11.Text = My.Computer.Clipboard.GetText
             webname11.Text = wname
 
-        ElseIf ty.Name = "paste12" Then
+        ElseIf pasteButton.Name = "paste12" Then
 
             webadd12.Text = My.Computer.Clipboard.GetText
             webname12.Text = wname
 
-        ElseIf ty.Name = "paste13" Then
+        ElseIf pasteButton.Name = "paste13" Then
 
             webadd13.Text = My.Computer.Clipboard.GetText
             webname13.Text = wname
 
-        ElseIf ty.Name = "paste14" Then
+        ElseIf pasteButton.Name = "paste14" Then
 
             webadd14.Text = My.Computer.Clipboard.GetText
             webname14.Text = wname
 
-        ElseIf ty.Name = "paste15" Then
+        ElseIf pasteButton.Name = "paste15" Then
 
             webadd15.Text = My.Computer.Clipboard.GetText
             webname15.Text = wname
 
-        ElseIf ty.Name = "paste16" Then
+        ElseIf pasteButton.Name = "paste16" Then
 
             webadd16.Text = My.Computer.Clipboard.GetText
             webname16.Text = wname
 
-        ElseIf ty.Name = "paste17" Then
+        ElseIf pasteButton.Name = "paste17" Then
 
             webadd17.Text = My.Computer.Clipboard.GetText
             webname17.Text = wname
 
-        ElseIf ty.Name = "paste18" Then
+        ElseIf pasteButton.Name = "paste18" Then
 
             webadd18.Text = My.Computer.Clipboard.GetText
             webname18.Text = wname
 
-        ElseIf ty.Name = "paste19" Then
+        ElseIf pasteButton.Name = "paste19" Then
 
             webadd19.Text = My.Computer.Clipboard.GetText
             webname19.Text = wname
 
-        ElseIf ty.Name = "paste20" Then
+        ElseIf pasteButton.Name = "paste20" Then
 
             webadd20.Text = My.Computer.Clipboard.GetText
             webname20.Text = wname
