@@ -43,27 +43,27 @@ Partial Public Class Form1
         ' The timer's number picks which author and authorlink pair of section sn is read; an
         ' empty name hides Label6.
         If Ltxt.Text = 0 Then
-            Dim xxname = GetINI("sn", "author", "", snpath)
-            Label6.Text = xxname
-            Dim xxlink = GetINI("sn", "authorlink", "", snpath)
-            bgno.Tag = xxlink
+            Dim authorName = GetINI("sn", "author", "", snpath)
+            Label6.Text = authorName
+            Dim authorLink = GetINI("sn", "authorlink", "", snpath)
+            bgno.Tag = authorLink
 
         ElseIf Ltxt.Text = 1 Then
-            Dim xxname = GetINI("sn", "author2", "", snpath)
-            Label6.Text = xxname
-            Dim xxlink = GetINI("sn", "authorlink2", "", snpath)
-            bgno.Tag = xxlink
+            Dim authorName = GetINI("sn", "author2", "", snpath)
+            Label6.Text = authorName
+            Dim authorLink = GetINI("sn", "authorlink2", "", snpath)
+            bgno.Tag = authorLink
 
         ElseIf Ltxt.Text = 2 Then
-            Dim xxname = GetINI("sn", "author3", "", snpath)
-            Label6.Text = xxname
-            Dim xxlink = GetINI("sn", "authorlink3", "", snpath)
-            bgno.Tag = xxlink
+            Dim authorName = GetINI("sn", "author3", "", snpath)
+            Label6.Text = authorName
+            Dim authorLink = GetINI("sn", "authorlink3", "", snpath)
+            bgno.Tag = authorLink
         ElseIf Ltxt.Text = 3 Then
-            Dim xxname = GetINI("sn", "author4", "", snpath)
-            Label6.Text = xxname
-            Dim xxlink = GetINI("sn", "authorlink4", "", snpath)
-            bgno.Tag = xxlink
+            Dim authorName = GetINI("sn", "author4", "", snpath)
+            Label6.Text = authorName
+            Dim authorLink = GetINI("sn", "authorlink4", "", snpath)
+            bgno.Tag = authorLink
         End If
 
 

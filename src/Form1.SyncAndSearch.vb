@@ -6,8 +6,8 @@ Partial Public Class Form1
 
     Private Sub link1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles link1.MouseClick, link2.MouseClick, link3.MouseClick, link4.MouseClick, link8.MouseClick, link7.MouseClick, link6.MouseClick, link5.MouseClick
         On Error Resume Next
-        Dim loadInLabel As Label = DirectCast(sender, Label)
-        Select Case loadInLabel.Name
+        Dim link As Label = DirectCast(sender, Label)
+        Select Case link.Name
             Case "link1"
                 Process.Start(link1.Tag)
             Case "link2"
@@ -27,62 +27,62 @@ Partial Public Class Form1
         End Select
     End Sub
     Private Sub link1_mousedown(ByVal sender As Object, ByVal e As System.EventArgs) Handles link1.MouseDown, link2.MouseDown, link3.MouseDown, link4.MouseDown, link8.MouseDown, link7.MouseDown, link6.MouseDown, link5.MouseDown
-        Dim jumpInLabel As Label = DirectCast(sender, Label)
-        If jumpInLabel.Name = "link1" Then
+        Dim link As Label = DirectCast(sender, Label)
+        If link.Name = "link1" Then
             link1.ForeColor = Color.Gold
-        ElseIf jumpInLabel.Name = "link2" Then
+        ElseIf link.Name = "link2" Then
             link2.ForeColor = Color.Gold
-        ElseIf jumpInLabel.Name = "link3" Then
+        ElseIf link.Name = "link3" Then
             link3.ForeColor = Color.Gold
-        ElseIf jumpInLabel.Name = "link4" Then
+        ElseIf link.Name = "link4" Then
             link4.ForeColor = Color.Gold
-        ElseIf jumpInLabel.Name = "link5" Then
+        ElseIf link.Name = "link5" Then
             link5.ForeColor = Color.Gold
-        ElseIf jumpInLabel.Name = "link6" Then
+        ElseIf link.Name = "link6" Then
             link6.ForeColor = Color.Gold
-        ElseIf jumpInLabel.Name = "link7" Then
+        ElseIf link.Name = "link7" Then
             link7.ForeColor = Color.Gold
-        ElseIf jumpInLabel.Name = "link8" Then
+        ElseIf link.Name = "link8" Then
             link8.ForeColor = Color.Gold
         End If
     End Sub
     Private Sub link1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles link1.MouseEnter, link2.MouseEnter, link3.MouseEnter, link4.MouseEnter, link8.MouseEnter, link7.MouseEnter, link6.MouseEnter, link5.MouseEnter, link1.MouseUp, link2.MouseUp, link3.MouseUp, link4.MouseUp, link5.MouseUp, link6.MouseUp, link7.MouseUp, link8.MouseUp
-        Dim jumpInLabel As Label = DirectCast(sender, Label)
-        If jumpInLabel.Name = "link1" Then
+        Dim link As Label = DirectCast(sender, Label)
+        If link.Name = "link1" Then
             link1.ForeColor = Color.Yellow
-        ElseIf jumpInLabel.Name = "link2" Then
+        ElseIf link.Name = "link2" Then
             link2.ForeColor = Color.Yellow
-        ElseIf jumpInLabel.Name = "link3" Then
+        ElseIf link.Name = "link3" Then
             link3.ForeColor = Color.Yellow
-        ElseIf jumpInLabel.Name = "link4" Then
+        ElseIf link.Name = "link4" Then
             link4.ForeColor = Color.Yellow
-        ElseIf jumpInLabel.Name = "link5" Then
+        ElseIf link.Name = "link5" Then
             link5.ForeColor = Color.Yellow
-        ElseIf jumpInLabel.Name = "link6" Then
+        ElseIf link.Name = "link6" Then
             link6.ForeColor = Color.Yellow
-        ElseIf jumpInLabel.Name = "link7" Then
+        ElseIf link.Name = "link7" Then
             link7.ForeColor = Color.Yellow
-        ElseIf jumpInLabel.Name = "link8" Then
+        ElseIf link.Name = "link8" Then
             link8.ForeColor = Color.Yellow
         End If
     End Sub
     Private Sub link1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles link1.MouseLeave, link2.MouseLeave, link3.MouseLeave, link4.MouseLeave, link5.MouseLeave, link6.MouseLeave, link7.MouseLeave, link8.MouseLeave
-        Dim jumpInLabel As Label = DirectCast(sender, Label)
-        If jumpInLabel.Name = "link1" Then
+        Dim link As Label = DirectCast(sender, Label)
+        If link.Name = "link1" Then
             link1.ForeColor = SystemColors.Menu
-        ElseIf jumpInLabel.Name = "link2" Then
+        ElseIf link.Name = "link2" Then
             link2.ForeColor = SystemColors.Menu
-        ElseIf jumpInLabel.Name = "link3" Then
+        ElseIf link.Name = "link3" Then
             link3.ForeColor = SystemColors.Menu
-        ElseIf jumpInLabel.Name = "link4" Then
+        ElseIf link.Name = "link4" Then
             link4.ForeColor = SystemColors.Menu
-        ElseIf jumpInLabel.Name = "link5" Then
+        ElseIf link.Name = "link5" Then
             link5.ForeColor = SystemColors.Menu
-        ElseIf jumpInLabel.Name = "link6" Then
+        ElseIf link.Name = "link6" Then
             link6.ForeColor = SystemColors.Menu
-        ElseIf jumpInLabel.Name = "link7" Then
+        ElseIf link.Name = "link7" Then
             link7.ForeColor = SystemColors.Menu
-        ElseIf jumpInLabel.Name = "link8" Then
+        ElseIf link.Name = "link8" Then
             link8.ForeColor = SystemColors.Menu
         End If
     End Sub
@@ -105,44 +105,44 @@ Partial Public Class Form1
             login.ShowDialog()
             注册.ForeColor = SystemColors.ButtonFace
         ElseIf 注册.Text = "注销" Then
-            Dim tmpvar As String = 登陆同步.Text
+            Dim userName As String = 登陆同步.Text
             登陆同步.Text = "登陆同步"
-            If Not IsPlainUserName(tmpvar) Then
+            If Not IsPlainUserName(userName) Then
                 Return
             End If
             Dim wclient As WebClient = New WebClient()
             wclient.Credentials = New NetworkCredential("YOUR_FTP_USER", "YOUR_FTP_PASSWORD")
             Dim ftpserver As String = GetINI("shegui", "ftpserver", "203.0.113.10", setinipath)
             Try
-                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/dateUs/" + tmpvar + ".txt", Application.StartupPath + "\设鬼初始化\fav.txt")
+                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/dateUs/" + userName + ".txt", Application.StartupPath + "\设鬼初始化\fav.txt")
             Catch ex As Exception
             End Try
             Try
-                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Mon.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Mon.xaml")
+                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + userName + "Mon.xaml", Application.StartupPath + "\设鬼初始化\" + userName + "\Mon.xaml")
             Catch ex As Exception
             End Try
             Try
-                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Tues.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Tues.xaml")
+                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + userName + "Tues.xaml", Application.StartupPath + "\设鬼初始化\" + userName + "\Tues.xaml")
             Catch ex As Exception
             End Try
             Try
-                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Wedn.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Wedn.xaml")
+                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + userName + "Wedn.xaml", Application.StartupPath + "\设鬼初始化\" + userName + "\Wedn.xaml")
             Catch ex As Exception
             End Try
             Try
-                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Thur.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Thur.xaml")
+                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + userName + "Thur.xaml", Application.StartupPath + "\设鬼初始化\" + userName + "\Thur.xaml")
             Catch ex As Exception
             End Try
             Try
-                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Fri.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Fri.xaml")
+                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + userName + "Fri.xaml", Application.StartupPath + "\设鬼初始化\" + userName + "\Fri.xaml")
             Catch ex As Exception
             End Try
             Try
-                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Sat.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Sat.xaml")
+                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + userName + "Sat.xaml", Application.StartupPath + "\设鬼初始化\" + userName + "\Sat.xaml")
             Catch ex As Exception
             End Try
             Try
-                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Sun.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Sun.xaml")
+                wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + userName + "Sun.xaml", Application.StartupPath + "\设鬼初始化\" + userName + "\Sun.xaml")
             Catch ex As Exception
             End Try
             wclient.Dispose()
@@ -150,20 +150,20 @@ Partial Public Class Form1
     End Sub
 
     Private Sub 登陆同步_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 有事问设鬼.MouseDown, 注册.MouseDown, 登陆同步.MouseDown, 在线工具.MouseDown, 网址收藏.MouseDown, 资源大全.MouseDown
-        Dim senderN As Label = CType(sender, Label)
-        senderN.ForeColor = SystemColors.ButtonFace
+        Dim senderLabel As Label = CType(sender, Label)
+        senderLabel.ForeColor = SystemColors.ButtonFace
     End Sub
     Private Sub 登陆同步_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 有事问设鬼.MouseLeave, 注册.MouseLeave, 登陆同步.MouseLeave, 在线工具.MouseLeave, 网址收藏.MouseLeave, 资源大全.MouseLeave
-        Dim senderN As Label = CType(sender, Label)
-        senderN.ForeColor = SystemColors.ButtonFace
+        Dim senderLabel As Label = CType(sender, Label)
+        senderLabel.ForeColor = SystemColors.ButtonFace
     End Sub
     Private Sub 登陆同步_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 有事问设鬼.MouseMove, 注册.MouseMove, 登陆同步.MouseMove
-        Dim senderN As Label = CType(sender, Label)
-        senderN.ForeColor = Color.Gold
+        Dim senderLabel As Label = CType(sender, Label)
+        senderLabel.ForeColor = Color.Gold
     End Sub
     Private Sub 登陆同步_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 有事问设鬼.MouseUp, 注册.MouseUp, 登陆同步.MouseUp, 在线工具.MouseUp, 网址收藏.MouseUp, 资源大全.MouseUp
-        Dim senderN As Label = CType(sender, Label)
-        senderN.ForeColor = SystemColors.ButtonFace
+        Dim senderLabel As Label = CType(sender, Label)
+        senderLabel.ForeColor = SystemColors.ButtonFace
     End Sub
 
     Private Sub Label6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label6.MouseDown
@@ -246,39 +246,39 @@ Partial Public Class Form1
     End Function
 
     Sub UpNote()
-        Dim tmpvar As String = 登陆同步.Text
-        If Not IsPlainUserName(tmpvar) Then
+        Dim userName As String = 登陆同步.Text
+        If Not IsPlainUserName(userName) Then
             Return
         End If
         Dim wclient As WebClient = New WebClient()
         wclient.Credentials = New NetworkCredential("YOUR_FTP_USER", "YOUR_FTP_PASSWORD")
         Dim ftpserver As String = GetINI("shegui", "ftpserver", "203.0.113.10", setinipath)
         Try
-            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Mon.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Mon.xaml")
+            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + userName + "Mon.xaml", Application.StartupPath + "\设鬼初始化\" + userName + "\Mon.xaml")
         Catch ex As Exception
         End Try
         Try
-            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Tues.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Tues.xaml")
+            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + userName + "Tues.xaml", Application.StartupPath + "\设鬼初始化\" + userName + "\Tues.xaml")
         Catch ex As Exception
         End Try
         Try
-            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Wedn.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Wedn.xaml")
+            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + userName + "Wedn.xaml", Application.StartupPath + "\设鬼初始化\" + userName + "\Wedn.xaml")
         Catch ex As Exception
         End Try
         Try
-            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Thur.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Thur.xaml")
+            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + userName + "Thur.xaml", Application.StartupPath + "\设鬼初始化\" + userName + "\Thur.xaml")
         Catch ex As Exception
         End Try
         Try
-            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Fri.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Fri.xaml")
+            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + userName + "Fri.xaml", Application.StartupPath + "\设鬼初始化\" + userName + "\Fri.xaml")
         Catch ex As Exception
         End Try
         Try
-            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Sat.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Sat.xaml")
+            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + userName + "Sat.xaml", Application.StartupPath + "\设鬼初始化\" + userName + "\Sat.xaml")
         Catch ex As Exception
         End Try
         Try
-            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + tmpvar + "Sun.xaml", Application.StartupPath + "\设鬼初始化\" + tmpvar + "\Sun.xaml")
+            wclient.UploadFile("ftp://" + ftpserver + "/htdocs/sgNotesBac/" + userName + "Sun.xaml", Application.StartupPath + "\设鬼初始化\" + userName + "\Sun.xaml")
         Catch ex As Exception
         End Try
         wclient.Dispose()
@@ -359,7 +359,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Puts the icon font on the toolbar's glyph buttons; each button keeps its size.
     ''' </summary>
-    Private Sub GetFontFamilyName(ByVal family As FontFamily)
+    Private Sub ApplyIconFont(ByVal family As FontFamily)
         ' Mono's libgdiplus cannot measure a font of a private collection once installed fonts are
         ' in use; there the family's name finds the same face among the installed fonts.
         Dim byName As Boolean = False
@@ -383,13 +383,13 @@ Partial Public Class Form1
         Dim ttf As String = Path.Combine(appath, "设鬼初始化", "sgFont.ttf")
         If My.Computer.FileSystem.FileExists(ttf) Then
             sgFonts.AddFontFile(ttf)
-            Invoke(gInstance, sgFonts.Families(0))
+            Invoke(iconFontApplier, sgFonts.Families(0))
         End If
     End Sub
 
     Private Sub checkstart()
-        Dim pows = GetINI("shegui", "power", "", setinipath)
-        If pows = "true" Then
+        Dim power = GetINI("shegui", "power", "", setinipath)
+        If power = "true" Then
             Invoke(New Action(Sub() 开机启动设置MenuItem1.Text = "开机启动设置(开)"))
         Else
             Invoke(New Action(Sub() 开机启动设置MenuItem1.Text = "开机启动设置(关)"))
@@ -483,13 +483,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub 网页_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles 网页.MouseEnter, 图像.MouseEnter, 图库.MouseEnter, 灵感.MouseEnter, 图标.MouseEnter, 网页模板.MouseEnter, 模型3D.MouseEnter, 材质贴图.MouseEnter, 影视模板.MouseEnter, 名博微信.MouseEnter, 网盘.MouseEnter, 文库.MouseEnter, 翻译.MouseEnter, 在线工具.MouseEnter, 网址收藏.MouseEnter, 资源大全.MouseEnter
-        Dim senderN As Label = CType(sender, Label)
-        senderN.ForeColor = Color.Gold
+        Dim senderLabel As Label = CType(sender, Label)
+        senderLabel.ForeColor = Color.Gold
     End Sub
     Private Sub 网页_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 网页.MouseLeave, 图像.MouseLeave, 图库.MouseLeave, 灵感.MouseLeave, 图标.MouseLeave, 网页模板.MouseLeave, 模型3D.MouseLeave, 材质贴图.MouseLeave, 影视模板.MouseLeave, 名博微信.MouseLeave, 网盘.MouseLeave, 文库.MouseLeave, 翻译.MouseLeave
-        Dim senderN As Label = CType(sender, Label)
-        If senderN.Name <> sosuoLei Then
-            senderN.ForeColor = SystemColors.ButtonFace
+        Dim senderLabel As Label = CType(sender, Label)
+        If senderLabel.Name <> sosuoLei Then
+            senderLabel.ForeColor = SystemColors.ButtonFace
         End If
     End Sub
     ''' <summary>
@@ -499,9 +499,9 @@ Partial Public Class Form1
         For Each lei As Label In New Label() {网页, 图像, 图库, 灵感, 图标, 网页模板, 模型3D, 材质贴图, 影视模板, 名博微信, 网盘, 文库, 翻译}
             lei.ForeColor = SystemColors.ButtonFace
         Next
-        Dim senderN As Label = CType(sender, Label)
-        senderN.ForeColor = Color.Gold
-        sosuoLei = senderN.Name
+        Dim senderLabel As Label = CType(sender, Label)
+        senderLabel.ForeColor = Color.Gold
+        sosuoLei = senderLabel.Name
     End Sub
 
     ''' <summary>

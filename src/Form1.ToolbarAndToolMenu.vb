@@ -52,9 +52,9 @@ Partial Public Class Form1
                 For Each link As HtmlElement In WebBrowser1.Document.GetElementsByTagName("input")
                     If link.GetAttribute("classname") = "searchInput" Then
                         link.SetAttribute("value", sosuotxt.Text)
-                        For Each de As HtmlElement In WebBrowser1.Document.GetElementsByTagName("input")
-                            If de.GetAttribute("classname") = "searchBtn" Then
-                                de.InvokeMember("click")
+                        For Each searchButton As HtmlElement In WebBrowser1.Document.GetElementsByTagName("input")
+                            If searchButton.GetAttribute("classname") = "searchBtn" Then
+                                searchButton.InvokeMember("click")
                                 Exit For
                             End If
                         Next
@@ -89,87 +89,87 @@ Partial Public Class Form1
     Private Sub 百度脑图_mousedown(ByVal sender As Object, ByVal e As System.EventArgs) Handles 提取网站图标.MouseDown, 屏幕取色.MouseDown, 便签.MouseDown, 高清截屏.MouseDown, 百度脑图.MouseDown, 屏幕涂鸦.MouseDown, H5在线出图快手.MouseDown, 书法字生成.MouseDown, 字体识别.MouseDown, OCR图片转文字.MouseDown, 简繁体转换.MouseDown, 在线抠图神器.MouseDown, 在线绘图.MouseDown, 拼脸画.MouseDown, ICO图标生成.MouseDown, 在线浏览字体.MouseDown, 站长工具.MouseDown
         ' Only Buttons are wired to these handlers. Attaching any other control type would make
         ' this cast throw.
-        Dim mybutt As Button = CType(sender, Button)
-        mybutt.ForeColor = Color.Gold
+        Dim toolButton As Button = CType(sender, Button)
+        toolButton.ForeColor = Color.Gold
     End Sub
     ''' <summary>
     ''' Hovering or releasing a button sets the hint text and moves the shared notes label to a
     ''' fixed x position for that button.
     ''' </summary>
     Private Sub 百度脑图_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles 提取网站图标.MouseUp, 提取网站图标.MouseEnter, 高清截屏.MouseUp, 高清截屏.MouseEnter, 屏幕取色.MouseUp, 屏幕取色.MouseEnter, 屏幕涂鸦.MouseUp, 屏幕涂鸦.MouseEnter, 百度脑图.MouseUp, 百度脑图.MouseEnter, 便签.MouseUp, 便签.MouseEnter, 色彩搭配.MouseEnter, 在线浏览字体.MouseUp, 在线浏览字体.MouseEnter, 简繁体转换.MouseUp, 简繁体转换.MouseEnter, OCR图片转文字.MouseUp, OCR图片转文字.MouseEnter, 字体识别.MouseUp, 字体识别.MouseEnter, 书法字生成.MouseUp, 书法字生成.MouseEnter, H5在线出图快手.MouseUp, H5在线出图快手.MouseEnter, ICO图标生成.MouseUp, ICO图标生成.MouseEnter, 拼脸画.MouseUp, 拼脸画.MouseEnter, 在线美图秀秀.MouseUp, 在线美图秀秀.MouseEnter, 在线抠图神器.MouseUp, 在线抠图神器.MouseEnter, 在线绘图.MouseUp, 在线绘图.MouseEnter, 站长工具.MouseEnter
-        Dim mybutt As Button = CType(sender, Button)
-        mybutt.ForeColor = Color.Yellow
+        Dim toolButton As Button = CType(sender, Button)
+        toolButton.ForeColor = Color.Yellow
 
         ' The match is on the designer Name, not on the button's caption. Option Compare Text
         ' makes it case-insensitive. A renamed control falls through with no Else, leaving the
         ' previous hint in place.
-        If mybutt.Name = "百度脑图" Then
+        If toolButton.Name = "百度脑图" Then
             notes.Text = "百度思维导图"
             ' The Left values are literals and are not computed from the button's position. Moving
             ' a button on the form does not move its hint.
             notes.Left = 213
-        ElseIf mybutt.Name = "高清截屏" Then
+        ElseIf toolButton.Name = "高清截屏" Then
             notes.Text = "高清截屏"
             notes.Left = 363
-        ElseIf mybutt.Name = "屏幕涂鸦" Then
+        ElseIf toolButton.Name = "屏幕涂鸦" Then
             notes.Text = "屏幕涂鸦"
             notes.Left = 334
-        ElseIf mybutt.Name = "屏幕取色" Then
+        ElseIf toolButton.Name = "屏幕取色" Then
             notes.Text = "屏幕取色"
             notes.Left = 275
-        ElseIf mybutt.Name = "便签" Then
+        ElseIf toolButton.Name = "便签" Then
             notes.Text = "设鬼云便签"
             notes.Left = 245
-        ElseIf mybutt.Name = "提取网站图标" Then
+        ElseIf toolButton.Name = "提取网站图标" Then
             notes.Text = "提取网站图标"
             notes.Left = 375
-        ElseIf mybutt.Name = "色彩搭配" Then
+        ElseIf toolButton.Name = "色彩搭配" Then
             notes.Text = "色彩搭配"
             notes.Left = 303
-        ElseIf mybutt.Name = "H5在线出图快手" Then
+        ElseIf toolButton.Name = "H5在线出图快手" Then
             notes.Text = "H5动画在线做"
             notes.Left = 757
-        ElseIf mybutt.Name = "书法字生成" Then
+        ElseIf toolButton.Name = "书法字生成" Then
             notes.Text = "各种书法字体生成"
             notes.Left = 451
-        ElseIf mybutt.Name = "字体识别" Then
+        ElseIf toolButton.Name = "字体识别" Then
             notes.Text = "求字体-字体识别"
             notes.Left = 485
-        ElseIf mybutt.Name = "OCR图片转文字" Then
+        ElseIf toolButton.Name = "OCR图片转文字" Then
             notes.Text = "OCR图片转文字"
             notes.Left = 518
-        ElseIf mybutt.Name = "简繁体转换" Then
+        ElseIf toolButton.Name = "简繁体转换" Then
             notes.Text = "简繁体转换"
             notes.Left = 561
-        ElseIf mybutt.Name = "在线绘图" Then
+        ElseIf toolButton.Name = "在线绘图" Then
             notes.Text = "好用的在线绘图"
             notes.Left = 602
-        ElseIf mybutt.Name = "在线抠图神器" Then
+        ElseIf toolButton.Name = "在线抠图神器" Then
             notes.Text = "在线抠图神器"
             notes.Left = 634
-        ElseIf mybutt.Name = "拼脸画" Then
+        ElseIf toolButton.Name = "拼脸画" Then
             notes.Text = "记忆拼脸刑侦专用"
             notes.Left = 685
-        ElseIf mybutt.Name = "ICO图标生成" Then
+        ElseIf toolButton.Name = "ICO图标生成" Then
             notes.Text = "ICO图标生成"
             notes.Left = 730
-        ElseIf mybutt.Name = "在线浏览字体" Then
+        ElseIf toolButton.Name = "在线浏览字体" Then
             notes.Text = "在线浏览字体"
             notes.Left = 432
-        ElseIf mybutt.Name = "在线美图秀秀" Then
+        ElseIf toolButton.Name = "在线美图秀秀" Then
             notes.Text = "在线美图秀秀"
             notes.Left = 667
-        ElseIf mybutt.Name = "站长工具" Then
+        ElseIf toolButton.Name = "站长工具" Then
             notes.Text = "站长工具"
             notes.Left = 801
         End If
     End Sub
 
     Private Sub 百度脑图_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 便签.MouseLeave, 提取网站图标.MouseLeave, 屏幕取色.MouseLeave, 高清截屏.MouseLeave, 百度脑图.MouseLeave, 屏幕涂鸦.MouseLeave, 色彩搭配.MouseLeave, H5在线出图快手.MouseLeave, 书法字生成.MouseLeave, 字体识别.MouseLeave, OCR图片转文字.MouseLeave, 简繁体转换.MouseLeave, 在线抠图神器.MouseLeave, 拼脸画.MouseLeave, ICO图标生成.MouseLeave, 在线浏览字体.MouseLeave, 在线绘图.MouseLeave, 站长工具.MouseLeave, 在线美图秀秀.MouseLeave
-        Dim mybutt As Button = CType(sender, Button)
+        Dim toolButton As Button = CType(sender, Button)
         ' The colour is reset to SystemColors.Menu, not to a stored original, so it assumes all
         ' these buttons start with that ForeColor.
-        mybutt.ForeColor = SystemColors.Menu
+        toolButton.ForeColor = SystemColors.Menu
         notes.Text = ""
         ' The label is emptied and parked back at x = 32 until the next hover.
         notes.Left = 32

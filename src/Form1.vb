@@ -26,7 +26,7 @@ Partial Public Class Form1
     ''' </summary>
     Dim sno As String = GetINI("sn", "sno", "", snpath)
     Dim threadchk As New Thread(AddressOf threadCheckError)
-    Dim gInstance As Action(Of FontFamily) = AddressOf GetFontFamilyName
+    Dim iconFontApplier As Action(Of FontFamily) = AddressOf ApplyIconFont
 
 #End Region
 
