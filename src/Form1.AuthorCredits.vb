@@ -8,27 +8,27 @@ Imports System.Windows.Forms
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Dim j As Integer
+    Dim authorSlot As Integer
 
     Private Sub Timer2txt_Tick(sender As Object, e As EventArgs) Handles Timer2txt.Tick
         ' The first tick waits for the designer interval; every later tick waits 8000 ms.
         Timer2txt.Interval = 8000
-        If j = 0 Then
+        If authorSlot = 0 Then
             Ltxt.Text = 0
         End If
-        If j = 1 Then
+        If authorSlot = 1 Then
             Ltxt.Text = 1
         End If
-        If j = 2 Then
+        If authorSlot = 2 Then
             Ltxt.Text = 2
         End If
-        ' Setting j to -1 lets the increment below wrap it to 0, so the order runs 0, 1, 2, 3, 0.
-        If j = 3 Then
+        ' Setting authorSlot to -1 lets the increment below wrap it to 0, so the order runs 0, 1, 2, 3, 0.
+        If authorSlot = 3 Then
             Ltxt.Text = 3
-            j = -1
+            authorSlot = -1
         End If
 
-        j = j + 1
+        authorSlot = authorSlot + 1
     End Sub
     Private Sub Label6_TextChanged(sender As Object, e As EventArgs) Handles Label6.TextChanged
         If Label6.Text = "" Then
