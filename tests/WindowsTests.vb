@@ -26,7 +26,7 @@ Public Class WindowsTests
     End Sub
 
     <Fact>
-    Public Sub SavedFavouritesBecomeCaptionsFromShegiuIniOrWhenLoggedInFromFavTxt()
+    Public Sub SavedFavouritesBecomeCaptionsFromSheguiIniOrWhenLoggedInFromFavTxt()
         Dim f = Stage.Form1()
         For Each user In {"登陆同步", "小李"}
             OnUI(Sub()
